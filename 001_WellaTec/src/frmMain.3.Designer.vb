@@ -1,0 +1,57 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents btnPSort As System.Windows.Forms.Button
+    Friend WithEvents chk2 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkAll As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents btn2CsAdd As System.Windows.Forms.Button
+    Friend WithEvents rdo2CsRofEx As System.Windows.Forms.RadioButton
+    Friend WithEvents rdo2CsRof As System.Windows.Forms.RadioButton
+    Friend WithEvents rdo2CsNot As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnTipAdd As System.Windows.Forms.Button
+    Friend WithEvents rdoTipRofEx As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoTipRof As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoTipNot As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents num2T As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents lblKsoSum As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents lblFSum As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents txt2KsK As System.Windows.Forms.TextBox
+    Friend WithEvents txt2SS As System.Windows.Forms.TextBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents txtTipK As System.Windows.Forms.TextBox
+    Friend WithEvents txtTipS As System.Windows.Forms.TextBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents txtKksK As System.Windows.Forms.TextBox
+    Friend WithEvents txtKksS As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
+    Friend WithEvents numKks As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents chkBt As System.Windows.Forms.CheckBox
+    Friend WithEvents txtBkK As System.Windows.Forms.TextBox
+    Friend WithEvents txtBkS As System.Windows.Forms.TextBox
+    Friend WithEvents txtSiK As System.Windows.Forms.TextBox
+    Friend WithEvents txtSiS As System.Windows.Forms.TextBox
+    Friend WithEvents numSl As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtBsK As System.Windows.Forms.TextBox
+    Friend WithEvents txtBsS As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents numBs As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtBwK As System.Windows.Forms.TextBox
+    Friend WithEvents txtBwS As System.Windows.Forms.TextBox
+    Friend WithEvents numBw As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtDsK As System.Windows.Forms.TextBox
+    Friend WithEvents txtDsS As System.Windows.Forms.TextBox
+    Friend WithEvents numDs As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents txt2TK As System.Windows.Forms.TextBox
+    Friend WithEvents txt2TS As System.Windows.Forms.TextBox
+    Friend WithEvents chk2SS As System.Windows.Forms.CheckBox
+    Friend WithEvents chkTipS As System.Windows.Forms.CheckBox
+    Friend WithEvents txtSlZ As System.Windows.Forms.TextBox
+    Friend WithEvents txtBsZ As System.Windows.Forms.TextBox
+    Friend WithEvents txtBwZ As System.Windows.Forms.TextBox
+    Friend WithEvents txtDsZ As System.Windows.Forms.TextBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents lblZSUM As System.Windows.Forms.Label
+    Friend WithEvents lblZr1 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents agsPMain As AxGoSpreadLib.AxGoSpread
+    Friend WithEvents gbBmp As System.Windows.Forms.GroupBox
+    Friend WithEvents chkSibo As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents rdoClr2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoClrB As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoClr1 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents rdoBmpS As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoBmpL As System.Windows.Forms.RadioButton
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnPsave1 As System.Windows.Forms.Button
+    Friend WithEvents agsFuka As AxGoSpreadLib.AxGoSpread
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents dgvPM As System.Windows.Forms.DataGridView
+    Friend WithEvents dgvMSI As System.Windows.Forms.DataGridView
+    Friend WithEvents SS1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ss1_lbl1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ss1_lbl2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents dgvAGS As System.Windows.Forms.DataGridView
+    Friend WithEvents Column19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column20 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
