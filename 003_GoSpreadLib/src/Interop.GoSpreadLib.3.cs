@@ -21,6 +21,49 @@ namespace GoSpreadLib
     public class GoSpreadClass : _DGSpread, GoSpread, _DGSpreadEvents_Event
     {
         
+        [DispId(4095)]
+        public virtual extern bool Dummy
+        {
+            [DispId(4095)]
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            get;
+            [DispId(4095)]
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            set;
+        }
+        
+        public virtual extern event _DGSpreadEvents_FireClickEventHandler FireClick;
+        
+        public virtual extern event _DGSpreadEvents_FireDblClickEventHandler FireDblClick;
+        
+        public virtual extern event _DGSpreadEvents_FireKeyDownEventHandler FireKeyDown;
+        
+        public virtual extern event _DGSpreadEvents_FireKeyPressEventHandler FireKeyPress;
+        
+        public virtual extern event _DGSpreadEvents_FireKeyUpEventHandler FireKeyUp;
+        
+        public virtual extern event _DGSpreadEvents_FireMouseDownEventHandler FireMouseDown;
+        
+        public virtual extern event _DGSpreadEvents_FireMouseDblClickEventHandler FireMouseDblClick;
+        
+        public virtual extern event _DGSpreadEvents_FireMouseMoveEventHandler FireMouseMove;
+        
+        public virtual extern event _DGSpreadEvents_FireMouseUpEventHandler FireMouseUp;
+        
+        public virtual extern event _DGSpreadEvents_BtnClickEventHandler BtnClick;
+        
+        public virtual extern event _DGSpreadEvents_ChkClickEventHandler ChkClick;
+        
+        public virtual extern event _DGSpreadEvents_CmbSelChangedEventHandler CmbSelChanged;
+        
+        public virtual extern event _DGSpreadEvents_LeaveCellEventHandler LeaveCell;
+        
+        public virtual extern event _DGSpreadEvents_EnterCellEventHandler EnterCell;
+        
+        public virtual extern event _DGSpreadEvents_ScrollXEventHandler ScrollX;
+        
+        public virtual extern event _DGSpreadEvents_ScrollYEventHandler ScrollY;
+        
         /// <summary>
         /// DispId -552 is the standard OLE DISPID_ABOUTBOX, which is why it sits outside the
         /// 4096-based range used by the other members.

@@ -11,6 +11,8 @@ namespace GoSpreadLib
     [Guid("6403A3AE-E35E-44E7-9EE9-F45A1BE6D97A"), ComImport, TypeLibType((short) 0x1000), InterfaceType((short) 2)]
     public interface _DGSpread
     {
+        [DispId(0xfff)]
+        bool Dummy { [DispId(0xfff)] get; [DispId(0xfff)] set; }
         [DispId(-552)]
         void AboutBox();
         /// <summary>
