@@ -395,6 +395,51 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
+#Region "合計計算「totleKeisan」"
+    ''' <summary>
+    ''' agsTotal の値引後 (3,1)、消費税 (4,2)、税込計 (5,1)、非課税計 (6,1)、総合計 (7,1) と、
+    ''' 預り金 (8,1) を引いたヘッダー金額 lbl5 を計算する。消費税は txtTax（%）で、1円未満は切り捨て。
+    ''' </summary>
+    Private Sub totleKeisan()
+        Dim NebikiGSum As Long
+        Dim SZeiGaku As Long
+        Dim HZSum As Long = 0
+        Dim Sum As Long
+        Dim irow As Integer
+
+        NebikiGSum = toLng(agsTotal.GetText2(1, 1, "0")) - toLng(agsTotal.GetText2(2, 1, "0"))
+        SZeiGaku = NebikiGSum * toLng(txtTax.Text) \ 100
+
+        ' 非課税項目は agsHKZ1 の 1 行目から GetMaxRows - 2 行目まで（stPrn と同じ範囲）
+        For irow = 1 To agsHKZ1.GetMaxRows - 2
+            HZSum = HZSum + toLng(agsHKZ1.GetText2(irow, 2, "0"))
+        Next
+        Sum = NebikiGSum + SZeiGaku + HZSum
+
+        With agsTotal
+            .SetText(3, 1, NebikiGSum.ToString("n0"))
+            .SetText(4, 2, SZeiGaku.ToString("n0"))
+            .SetText(5, 1, (NebikiGSum + SZeiGaku).ToString("n0"))
+            .SetText(6, 1, HZSum.ToString("n0"))
+            .SetText(7, 1, Sum.ToString("n0"))
+        End With
+
+        lbl5.Text = (Sum - toLng(agsTotal.GetText2(8, 1, "0"))).ToString("n0")
+
+    End Sub
+
+    ''' <summary>
+    ''' 空白や数値でない文字列は 0 とする。
+    ''' </summary>
+    Private Function toLng(ByVal s As String) As Long
+        Try
+            Return CLng(s)
+        Catch ex As Exception
+            Return 0
+        End Try
+    End Function
+#End Region
+
 #Region "DGV2セル変更イベント「DGV2_CellValueChanged」"
     Private Sub DGV2_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV2.CellValueChanged
 
@@ -678,6 +723,24 @@ Partial Public Class frmMain
 
         Catch ex As Exception
 
+        End Try
+    End Sub
+#End Region
+
+#Region "部品一覧「lstBunrui」「lstBunrui2」"
+    Private Sub lstBunrui_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lstBunrui.SelectedIndexChanged
+        ' 選んだ分類の区分を一覧にする
+        Try
+            Ta_tblBunrui2.FillByBNum(DsBuhinDB.tblBunrui2, CInt(lstBunrui.SelectedValue))
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub lstBunrui2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lstBunrui2.SelectedIndexChanged
+        ' 選んだ区分の部品を DGV1 に表示する
+        Try
+            Ta_tblBuhin.FillByKNum(DsBuhinDB.tblBuhin, CInt(lstBunrui2.SelectedValue))
+        Catch ex As Exception
         End Try
     End Sub
 #End Region

@@ -500,6 +500,42 @@ Partial Public Class frmMain
     End Sub
 
 
+    ''' <summary>
+    ''' 塗装の小計を agsSubTotal に書く：(5,1) 塗装工賃計 + 付加数値計、(6,1) 材料費合計、
+    ''' (7,1) 基礎加算計、(8,1) その合計。続けて Keisan で (3,1) と agsTotal を更新する。
+    ''' </summary>
+    Private Sub sbTotal()
+        Dim PaintSum As Long = toLng(lblPSum.Text) + toLng(lblFSum.Text)
+        Dim PaintZairyo As Long = toLng(lblZrSum.Text)
+        Dim PaintBump As Long = toLng(lblKsoSum.Text)
+
+        With agsSubTotal
+            .SetText(5, 1, PaintSum.ToString("n0"))
+            .SetText(6, 1, PaintZairyo.ToString("n0"))
+            .SetText(7, 1, PaintBump.ToString("n0"))
+            .SetText(8, 1, (PaintSum + PaintZairyo + PaintBump).ToString("n0"))
+        End With
+
+        Keisan(1)
+    End Sub
+
+    Private Sub TabPage5_Paint(sender As Object, e As PaintEventArgs) Handles TabPage5.Paint
+        ' 塗装作業のリストは空のときだけ読み込む
+        If DsPaint1.TKubunDB.Count = 0 Then taTKubunDB.Fill(DsPaint1.TKubunDB)
+        If DsPaint1.PPKubun.Count = 0 Then taPPKubun.Fill(DsPaint1.PPKubun)
+        If DsPaint1.PPSiz.Count = 0 Then taPPSiz.Fill(DsPaint1.PPSiz)
+    End Sub
+
+    Private Sub TabPage6_Paint(sender As Object, e As PaintEventArgs) Handles TabPage6.Paint
+        lblFSum.Text = sumFs.ToString("#,###")
+        lblKsoSum.Text = sumKk.ToString("#,###")
+        lblZSUM.Text = sumZr.ToString("#,###")
+    End Sub
+
+    Private Sub TabPage7_Paint(sender As Object, e As PaintEventArgs) Handles TabPage7.Paint
+        stMeisaiP()
+    End Sub
+
     '備考部分開発部分
     Private Sub Button7_Click_1(sender As Object, e As EventArgs) Handles Button7.Click
         Dim txt1 As String = Nothing
@@ -544,7 +580,7 @@ Partial Public Class frmMain
     End Sub
 
     '一時保存ボタン
-    Private Sub btnPsave1_Click(sender As Object, e As EventArgs) Handles btnPsave1.Click
+    Private Sub btnPsave1_Click(sender As Object, e As EventArgs) Handles btnPsave1.Click, Button6.Click, Button8.Click
         ' The wait cursor and status text stay in place through onceSave and then stPrn. They are
         ' reset only after both return.
         Me.Cursor = Cursors.WaitCursor

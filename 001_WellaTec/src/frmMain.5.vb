@@ -323,7 +323,7 @@ Partial Public Class frmMain
             '低隠蔽加算
             Try
                 _putData = Nothing
-                _putData = txtTipS.Text
+                _putData = txtTipK.Text
                 .SetText(8, 5, _putData)
             Catch ex As Exception
 
@@ -332,7 +332,7 @@ Partial Public Class frmMain
             '２コート
             Try
                 _putData = Nothing
-                _putData = txt2SS.Text
+                _putData = txt2KsK.Text
                 .SetText(9, 5, _putData)
             Catch ex As Exception
 
@@ -379,5 +379,70 @@ Partial Public Class frmMain
         stMeisaiM()
 
     End Sub
+    ''' <summary>
+    ''' 塗装明細 dgvPM を作り直す：dgvP の入力行（作業は パネル区分 P と 範囲 PSize）のあとに、
+    ''' agsFuka の 1～9 行目のうち工賃か材料費のある付加項目を並べる。
+    ''' </summary>
+    Private Sub stMeisaiP()
+        Dim i As Integer
+
+        dgvPM.Rows.Clear()
+
+        For i = 0 To dgvP.RowCount - 1
+            If rowFilled(dgvP, i, 2, 10) Then
+                dgvPM.Rows.Add(dgvP(2, i).Value, dgvP(3, i).Value, dgvP(6, i).Value, _
+                               Trim(dgvP(4, i).Value & " " & dgvP(5, i).Value), _
+                               dgvP(7, i).Value, dgvP(8, i).Value, Nothing, Nothing, dgvP(10, i).Value)
+            End If
+        Next
+
+        With agsFuka
+            For i = 1 To 9
+                If .GetText2(i, 5, "") <> "" Or .GetText2(i, 6, "") <> "" Then
+                    dgvPM.Rows.Add(Nothing, .GetText2(i, 0, ""), Nothing, Nothing, _
+                                   .GetText2(i, 4, ""), .GetText2(i, 5, ""), Nothing, Nothing, .GetText2(i, 6, ""))
+                End If
+            Next
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' メイン明細 dgvMSI を作り直す：DGV2 の入力行の 2～10 列目、続けて dgvPM の行。
+    ''' </summary>
+    Private Sub stMeisaiM()
+        Dim i As Integer
+        Dim j As Integer
+        Dim v(8) As Object
+
+        dgvMSI.Rows.Clear()
+
+        For i = 0 To DGV2.RowCount - 1
+            If rowFilled(DGV2, i, 2, 10) Then
+                For j = 0 To 8
+                    v(j) = DGV2(j + 2, i).Value
+                Next
+                dgvMSI.Rows.Add(v)
+            End If
+        Next
+
+        For i = 0 To dgvPM.RowCount - 1
+            For j = 0 To 8
+                v(j) = dgvPM(j, i).Value
+            Next
+            dgvMSI.Rows.Add(v)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' c1～c2 列のどれかに値がある行を入力行とみなす（新規行は除く）。
+    ''' </summary>
+    Private Function rowFilled(ByVal dg As DataGridView, ByVal row As Integer, ByVal c1 As Integer, ByVal c2 As Integer) As Boolean
+        If dg.Rows(row).IsNewRow Then Return False
+        For c As Integer = c1 To c2
+            If CStr(dg(c, row).Value) <> "" Then Return True
+        Next
+        Return False
+    End Function
+
 
 End Class

@@ -525,6 +525,10 @@ Partial Public Class frmMain
 
     End Sub
 
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Me.Close()
+    End Sub
+
     Private Sub dgvAGS_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs) Handles dgvAGS.CellBeginEdit
         Dim iRow As Integer = 0
         Dim iCol As Integer = 0

@@ -5,6 +5,66 @@ Imports System.Data.OleDb
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
+    Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim i As Integer
+
+        'グリッドの大きさ
+        With g_AGS
+            AGS1.SetMaxRows(.ags1Rows)
+            AGS1.SetMaxCols(.ags1Cols)
+            dgvAGS.ColumnCount = .ags1Cols
+            dgvAGS.RowCount = .ags1Rows
+            agsBMain.SetMaxRows(.agsBMainRows)
+            agsBMain.SetMaxCols(.agsBMainCols)
+            agsHKZ1.SetMaxRows(.agsHKZ1Rows)
+            agsHKZ1.SetMaxCols(.agsHKZ1Cols)
+            agsSubTotal.SetMaxRows(.agsSubTotalRows)
+            agsSubTotal.SetMaxCols(.agsSubTotalCols)
+            agsTotal.SetMaxRows(.agsTotalRows)
+            agsTotal.SetMaxCols(.agsTotalCols)
+            dgvJisya.ColumnCount = .agsJisyaCols
+            dgvBank.ColumnCount = .agsBankCols
+            dgvSetHDai.ColumnCount = .agsSetHDaiCols
+        End With
+        agsHdai.SetMaxRows(m_MMaxRows)
+        agsHdai.SetMaxCols(m_MMaxCols)
+
+        '見出し
+        Dim sbCap() As String = {"", "工賃計", "部品計", "小計", "", "塗装工賃", "塗装材料", "基礎加算", "塗装計"}
+        Dim tCap() As String = {"", "合計", "値引", "値引後", "消費税", "税込計", "非課税計", "総合計", "預り金"}
+        For i = 1 To 8
+            agsSubTotal.SetText(i, 0, sbCap(i))
+            agsTotal.SetText(i, 0, tCap(i))
+        Next
+        agsHKZ1.SetText(0, 0, "非課税項目")
+
+        '設定
+        openCSV(strFile_CSV, dgvMS)
+        openCSV(strFile_JCSV, dgvJisya)
+        openCSV(strFile_BCSV, dgvBank)
+        openCSV(strFile_HCSV, dgvSetHDai)
+        fnCSV = m_strDataPath & strFile_CSV
+
+        For i = 0 To dgvSetHDai.RowCount - 1
+            If Not dgvSetHDai.Rows(i).IsNewRow Then cboHdai.Items.Add(dgvSetHDai(0, i).Value)
+        Next
+
+        'レーバーレート・塗装レート・消費税率は自社情報の 9～11 行目
+        Try
+            txtRR.Text = dgvJisya(1, 8).Value
+            txtPR.Text = dgvJisya(1, 9).Value
+            txtTax.Text = dgvJisya(1, 10).Value
+            stPrn()
+        Catch ex As Exception
+        End Try
+
+        'マスター
+        taM_BI.Fill(DsBI.M_BI)
+        taM_Sagyo.Fill(DsSagyo.M_Sagyo)
+        Ta_tblBunrui1.Fill(DsBuhinDB.tblBunrui1)
+
+    End Sub
+
     ''' <summary>
     ''' Loads a CSV into dg through the Jet text driver. m_strDataPath is the folder, and fName is
     ''' the file inside it that serves as the table. HDR=YES takes the first line as column names.
