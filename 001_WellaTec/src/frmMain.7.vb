@@ -58,7 +58,13 @@ Partial Public Class frmMain
         Catch ex As Exception
         End Try
 
-        'マスター
+        'マスター（Mono の ListBox は DataSet の "表.列" をたどれないので、表につなぎ直す）
+        lstBunrui.DataSource = BsBunrui1
+        lstBunrui.DisplayMember = "分類"
+        lstBunrui.ValueMember = "BNum"
+        lstBunrui2.DataSource = New BindingSource(DsBuhinDB, "tblBunrui2")
+        lstBunrui2.DisplayMember = "区分"
+        lstBunrui2.ValueMember = "KNum"
         taM_BI.Fill(DsBI.M_BI)
         taM_Sagyo.Fill(DsSagyo.M_Sagyo)
         Ta_tblBunrui1.Fill(DsBuhinDB.tblBunrui1)

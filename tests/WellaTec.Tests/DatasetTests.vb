@@ -1,4 +1,3 @@
-Imports System.IO
 Imports System.Linq
 Imports WellaTec
 
@@ -8,15 +7,8 @@ Imports WellaTec
 Public Class DatasetTests
 
     Public Sub New()
-        ' The app's build writes 001_WellaTec/src/bin/<Configuration>/Temp/DP.mdb; this assembly
-        ' runs from tests/WellaTec.Tests/bin/<Configuration> (the base folder, also when shadow-copied).
-        ' The path is set the way setFolder sets it.
-        Dim dir As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd(Path.DirectorySeparatorChar)
-        Dim root As String = dir
-        Do Until Directory.Exists(Path.Combine(root, "001_WellaTec"))
-            root = Path.GetDirectoryName(root)
-        Loop
-        Module1.m_strMDB1 = Path.Combine(root, "001_WellaTec", "src", "bin", Path.GetFileName(dir)) & "\Temp\DP.mdb"
+        ' The database the app's build writes, at the path setFolder gives it.
+        Module1.m_strMDB1 = AppDir() & "\Temp\DP.mdb"
     End Sub
 
     <Fact>
