@@ -230,7 +230,7 @@ Partial Public Class frmMain
         Dim CellRow As Integer
         Dim CellColumn As Integer
         Dim iSisuu As Double
-        Dim kingao
+        Dim kingao As Long
         Dim kosu As Long
         Dim tannka As Double
         Dim Keikei As Long
@@ -441,6 +441,8 @@ Partial Public Class frmMain
 #End Region
 
 #Region "DGV2セル変更イベント「DGV2_CellValueChanged」"
+    Private inDGV2Changed As Boolean
+
     Private Sub DGV2_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV2.CellValueChanged
 
         Dim CellColumn As Integer
@@ -449,6 +451,10 @@ Partial Public Class frmMain
         Dim iKosuu As Long
         Dim iTannka As Double
 
+        ' Mono raises CellValueChanged again when the same value is written back (.NET does not),
+        ' so the formatted value written below would call this handler without end.
+        If inDGV2Changed Then Exit Sub
+        inDGV2Changed = True
 
         Try
             ' The column comes from the current cell, not from e. So when Keisan writes column 7
@@ -510,6 +516,7 @@ Partial Public Class frmMain
         Catch ex As Exception
 
         End Try
+        inDGV2Changed = False
 
     End Sub
 #End Region
