@@ -54,3 +54,36 @@ Friend Module TestApp
     End Sub
 
 End Module
+
+''' <summary>
+''' Answers the program's modal boxes while a test's call runs: each box that opens is recorded
+''' and closed through its button whose text is answer (or just closed), so no test waits on one.
+''' </summary>
+Friend Class BoxAnswerer
+    Implements IDisposable
+
+    Private ReadOnly answer As String
+    Private WithEvents tick As New Timer With {.Interval = 50}
+    Friend ReadOnly Seen As New List(Of Form)
+    ''' <summary>The text of each box (Mono's message box keeps it in msgbox_text).</summary>
+    Friend ReadOnly Texts As New List(Of String)
+
+    Friend Sub New(answer As String)
+        Me.answer = answer
+        tick.Start()
+    End Sub
+
+    Private Sub tick_Tick(sender As Object, e As EventArgs) Handles tick.Tick
+        Dim box As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso Not Seen.Contains(x))
+        If box Is Nothing Then Return
+        Seen.Add(box)
+        Dim f = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Texts.Add(If(f Is Nothing, box.Text, CStr(f.GetValue(box))))
+        Dim b As Button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.Text.Replace("&", "") = answer)
+        If b IsNot Nothing Then b.PerformClick() Else box.Close()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        tick.Dispose()
+    End Sub
+End Class
