@@ -379,6 +379,7 @@ Partial Public Class frmMain
         stMeisaiM()
 
     End Sub
+
     ''' <summary>
     ''' 塗装明細 dgvPM を作り直す：dgvP の入力行（作業は パネル区分 P と 範囲 PSize）のあとに、
     ''' agsFuka の 1～9 行目のうち工賃か材料費のある付加項目を並べる。
@@ -443,6 +444,5 @@ Partial Public Class frmMain
         Next
         Return False
     End Function
-
 
 End Class

@@ -49,7 +49,7 @@ Partial Public Class frmMain
             If Not dgvSetHDai.Rows(i).IsNewRow Then cboHdai.Items.Add(dgvSetHDai(0, i).Value)
         Next
 
-        'レーバーレート・塗装レート・消費税率は自社情報の 9～11 行目
+        'レーバーレート・塗装レート・消費税率は自社情報の 9～11 行目。stPrn がそれを g_Denpyo に取り込む
         Try
             txtRR.Text = dgvJisya(1, 8).Value
             txtPR.Text = dgvJisya(1, 9).Value

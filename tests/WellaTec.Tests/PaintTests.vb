@@ -25,6 +25,10 @@ Public Class PaintTests
 
             f.Button7.PerformClick()
             Assert.Equal("標準 / 一色 ", f.dgvP(6, 0).Value)
+
+            f.tabSub.SelectedTab = f.TabPage7    ' 塗装明細 shows the paint rows as they are
+            Application.DoEvents()
+            Assert.Equal("フロントバンパー スポイラー付", f.dgvPM(1, 0).Value)
         End Using
     End Sub
 

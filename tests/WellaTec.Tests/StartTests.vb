@@ -55,6 +55,18 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub FirstStart_MakesTheDataFolderWithTheMasterCsvs()
+        Prepare()
+        IO.Directory.Delete(m_strDataPath, True)
+        setFolder()
+        m_strMDB1 = AppDir() & "\Temp\DP.mdb"
+        For Each csv In {strFile_CSV, strFile_JCSV, strFile_BCSV, strFile_HCSV}
+            Assert.True(IO.File.Exists(m_strDataPath & csv), csv)
+        Next
+        Assert.True(IO.Directory.Exists(g_cp_FldN))
+    End Sub
+
+    <Fact>
     Public Sub Koutin_RoundsToAWholeYen()
         Dim k As New GoukeiKeisan
         Assert.Equal(12000L, k.koutin(1.5, 8000, 0))
