@@ -96,8 +96,15 @@ Public Class EstimateTests
             Assert.Equal("10,500", f.agsSubTotal.GetText2(5, 1, ""))
             Assert.Equal("10500", f.agsTotal.GetText2(1, 1, ""))
 
+            f.chkTipS.Checked = True
+            f.txtTipS.Text = "1"
+            Priv(f.txtTipS, "OnLeave", EventArgs.Empty)
+            Assert.Equal("7,000", f.agsSubTotal.GetText2(7, 1, ""))
+
             f.Button8.PerformClick()
+            Assert.Equal(2, f.dgvPM.RowCount)
             Assert.Equal({"2トーン色", "1.50", "10,500"}, {f.dgvPM(1, 0).Value, f.dgvPM(4, 0).Value, f.dgvPM(5, 0).Value})
+            Assert.Equal({"低隠蔽加算割増数値", "1.00", "7,000"}, {f.dgvPM(1, 1).Value, f.dgvPM(4, 1).Value, f.dgvPM(5, 1).Value})
         End Using
     End Sub
 
