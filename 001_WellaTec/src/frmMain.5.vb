@@ -440,7 +440,7 @@ Partial Public Class frmMain
     Private Function rowFilled(ByVal dg As DataGridView, ByVal row As Integer, ByVal c1 As Integer, ByVal c2 As Integer) As Boolean
         If dg.Rows(row).IsNewRow Then Return False
         For c As Integer = c1 To c2
-            If CStr(dg(c, row).Value) <> "" Then Return True
+            If Not IsDBNull(dg(c, row).Value) AndAlso CStr(dg(c, row).Value) <> "" Then Return True
         Next
         Return False
     End Function

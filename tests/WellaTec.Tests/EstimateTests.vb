@@ -108,4 +108,28 @@ Public Class EstimateTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub SortedRowsWithABlankPart_StandInTheDetailsAfterTempSave()
+        Using f = OpenMain()
+            f.tabMain.SelectedTab = f.TabPage4
+            TypeCell(f.DGV2, 3, 0, "Hood")
+            TypeCell(f.DGV2, 6, 0, "2")
+            f.btnSort.PerformClick()     ' the blank 部位 comes back from the sort as DBNull
+
+            f.tabMain.SelectedTab = f.TabPage2
+            f.tabSub.SelectedTab = f.TabPage5
+            Application.DoEvents()
+            f.lstTKubun.SelectedValue = 1815
+            f.dgvP.CurrentCell = f.dgvP(3, 0)
+            f.dgvPaintDB.CurrentCell = f.dgvPaintDB(3, 0)
+            Priv(f.dgvPaintDB, "OnCellContentClick", New DataGridViewCellEventArgs(3, 0))
+            TypeCell(f.dgvP, 7, 0, "1")
+            f.btnPSort.PerformClick()
+            f.btnPsave1.PerformClick()
+
+            Assert.Equal("リヤバンパー", f.dgvPM(1, 0).Value)
+            Assert.Equal({"Hood", "リヤバンパー"}, {f.dgvMSI(1, 0).Value, f.dgvMSI(1, 1).Value})
+        End Using
+    End Sub
+
 End Class
