@@ -27,7 +27,7 @@ Partial Public Class frmMain
 
         '読み込む数量を最終行の手前まで とりあえず
         Try
-            sVal0 = Me.DGV2.Item(0, lRows - 1).ToString
+            sVal0 = Me.DGV2.Item(0, lRows - 1).Value.ToString
         Catch exp As Exception
             sVal0 = Nothing
         End Try
@@ -457,10 +457,12 @@ Partial Public Class frmMain
         inDGV2Changed = True
 
         Try
-            ' The column comes from the current cell, not from e. So when Keisan writes column 7
-            ' while column 6 is current, column 6 is reformatted and column 7 is not cleared.
-            CellColumn = Me.DGV2.CurrentCell.ColumnIndex
-            CellRow = Me.DGV2.CurrentCell.RowIndex
+            ' Only a value the user commits in the edited cell is handled. Values that code writes
+            ' (Keisan's labour amount, the sort) leave the other cells of the row as they are.
+            If Me.DGV2.IsCurrentCellInEditMode Then
+                CellColumn = e.ColumnIndex
+                CellRow = e.RowIndex
+            End If
         Catch ex As Exception
 
         End Try

@@ -184,6 +184,7 @@ Partial Public Class frmMain
         Dim S As String = Nothing
 
         Dim cp As Integer
+        Dim sr As Integer = 0 '書き戻す並べ替え済みの行
         Dim Hprc As Integer = 0
         Dim pno As Integer = 0
         Dim Pnm As String = Nothing
@@ -198,7 +199,7 @@ Partial Public Class frmMain
 
         rc = Me.dgvP.RowCount
         Try
-            S = Me.dgvP(0, rc - 1).ToString
+            S = Me.dgvP(0, rc - 1).Value.ToString
         Catch ex As Exception
             S = Nothing
         End Try
@@ -326,23 +327,25 @@ Partial Public Class frmMain
                             srtDt.ImportRow(HRow)
                         Next
 
-                        ' Rows go back by position: grid row cp receives the cp-th sorted row, and
-                        ' all eleven columns are overwritten.
+                        ' The sorted rows go back in order into the grid rows that were read, and
+                        ' all eleven columns are overwritten. A row skipped above keeps its place.
                         For cp = 0 To (rc - 1)
-                            Me.dgvP(0, cp).Value = srtDt.Rows(cp)(0)
-                            Me.dgvP(1, cp).Value = srtDt.Rows(cp)(1)
-                            Me.dgvP(2, cp).Value = srtDt.Rows(cp)(2)
-                            Me.dgvP(3, cp).Value = srtDt.Rows(cp)(3)
-                            Me.dgvP(4, cp).Value = srtDt.Rows(cp)(4)
-                            Me.dgvP(5, cp).Value = srtDt.Rows(cp)(5)
-                            Me.dgvP(6, cp).Value = srtDt.Rows(cp)(6)
+                            If Me.dgvP(0, cp).Value Is Nothing Then Continue For
+                            Me.dgvP(0, cp).Value = srtDt.Rows(sr)(0)
+                            Me.dgvP(1, cp).Value = srtDt.Rows(sr)(1)
+                            Me.dgvP(2, cp).Value = srtDt.Rows(sr)(2)
+                            Me.dgvP(3, cp).Value = srtDt.Rows(sr)(3)
+                            Me.dgvP(4, cp).Value = srtDt.Rows(sr)(4)
+                            Me.dgvP(5, cp).Value = srtDt.Rows(sr)(5)
+                            Me.dgvP(6, cp).Value = srtDt.Rows(sr)(6)
 
-                            Me.dgvP(7, cp).Value = srtDt.Rows(cp)(7)
+                            Me.dgvP(7, cp).Value = srtDt.Rows(sr)(7)
 
-                            Me.dgvP(8, cp).Value = srtDt.Rows(cp)(8)
-                            Me.dgvP(9, cp).Value = srtDt.Rows(cp)(9) '20190306
+                            Me.dgvP(8, cp).Value = srtDt.Rows(sr)(8)
+                            Me.dgvP(9, cp).Value = srtDt.Rows(sr)(9) '20190306
 
-                            Me.dgvP(10, cp).Value = srtDt.Rows(cp)(10)
+                            Me.dgvP(10, cp).Value = srtDt.Rows(sr)(10)
+                            sr = sr + 1
                         Next
 
                     Catch ex As Exception
@@ -362,19 +365,21 @@ Partial Public Class frmMain
                     Next
 
                     For cp = 0 To (rc - 1)
-                        Me.dgvP(0, cp).Value = srtDt.Rows(cp)(0)
-                        Me.dgvP(1, cp).Value = srtDt.Rows(cp)(1)
-                        Me.dgvP(2, cp).Value = srtDt.Rows(cp)(2)
-                        Me.dgvP(3, cp).Value = srtDt.Rows(cp)(3)
-                        Me.dgvP(4, cp).Value = srtDt.Rows(cp)(4)
-                        Me.dgvP(5, cp).Value = srtDt.Rows(cp)(5)
-                        Me.dgvP(6, cp).Value = srtDt.Rows(cp)(6)
+                        If Me.dgvP(0, cp).Value Is Nothing Then Continue For
+                        Me.dgvP(0, cp).Value = srtDt.Rows(sr)(0)
+                        Me.dgvP(1, cp).Value = srtDt.Rows(sr)(1)
+                        Me.dgvP(2, cp).Value = srtDt.Rows(sr)(2)
+                        Me.dgvP(3, cp).Value = srtDt.Rows(sr)(3)
+                        Me.dgvP(4, cp).Value = srtDt.Rows(sr)(4)
+                        Me.dgvP(5, cp).Value = srtDt.Rows(sr)(5)
+                        Me.dgvP(6, cp).Value = srtDt.Rows(sr)(6)
 
-                        Me.dgvP(7, cp).Value = srtDt.Rows(cp)(7)
+                        Me.dgvP(7, cp).Value = srtDt.Rows(sr)(7)
 
-                        Me.dgvP(8, cp).Value = srtDt.Rows(cp)(8)
-                        Me.dgvP(9, cp).Value = srtDt.Rows(cp)(9) '20190306
-                        Me.dgvP(10, cp).Value = srtDt.Rows(cp)(10)
+                        Me.dgvP(8, cp).Value = srtDt.Rows(sr)(8)
+                        Me.dgvP(9, cp).Value = srtDt.Rows(sr)(9) '20190306
+                        Me.dgvP(10, cp).Value = srtDt.Rows(sr)(10)
+                        sr = sr + 1
                     Next
 
                 Catch ex As Exception

@@ -32,4 +32,22 @@ Public Class PaintTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Sort_KeepsATypedRowThatHasNoCatalogueCode()
+        Using f = OpenMain()
+            f.tabMain.SelectedTab = f.TabPage2
+            f.tabSub.SelectedTab = f.TabPage5
+            Application.DoEvents()
+            TypeCell(f.dgvP, 3, 0, "手入力")
+            TypeCell(f.dgvP, 2, 1, "後")
+            f.lstTKubun.SelectedValue = 1815
+            f.dgvP.CurrentCell = f.dgvP(3, 1)
+            f.dgvPaintDB.CurrentCell = f.dgvPaintDB(3, 0)
+            Priv(f.dgvPaintDB, "OnCellContentClick", New DataGridViewCellEventArgs(3, 0))
+
+            f.btnPSort.PerformClick()
+            Assert.Equal({"手入力", "リヤバンパー"}, {f.dgvP(3, 0).Value, f.dgvP(3, 1).Value})
+        End Using
+    End Sub
+
 End Class

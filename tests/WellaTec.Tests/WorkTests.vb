@@ -54,12 +54,15 @@ Public Class WorkTests
         Using f = OpenMain()
             f.tabMain.SelectedTab = f.TabPage4
             TypeCell(f.DGV2, 3, 0, "フード")
+            TypeCell(f.DGV2, 6, 0, "1")
             TypeCell(f.DGV2, 3, 1, "ドア")
             Assert.Equal({"999", "999001", "999", "999002"}, {f.DGV2(0, 0).Value, f.DGV2(1, 0).Value, f.DGV2(0, 1).Value, f.DGV2(1, 1).Value})
 
             f.DGV2(0, 1).Value = "100"
+            f.DGV2.CurrentCell = f.DGV2(7, 1)   ' the sort's writes keep the index of the row under the labour cell
             f.btnSort.PerformClick()
             Assert.Equal({"ドア", "フード"}, {f.DGV2(3, 0).Value, f.DGV2(3, 1).Value})
+            Assert.Equal("1", CStr(f.DGV2(6, 1).Value))
         End Using
     End Sub
 
