@@ -77,8 +77,7 @@ Partial Public Class frmMain
         stKey(txtBwS, txtBwK, 2)
     End Sub
     Private Sub txtBwK_TextChanged(sender As Object, e As EventArgs) Handles txtBwK.TextChanged
-        ' sumFs reads six amount boxes. Each must be empty or convertible to Long, because the sum
-        ' has no error handling.
+        ' sumFs reads six amount boxes. A box that is empty or will not convert to Long counts as 0.
         lblFSum.Text = sumFs.ToString("#,###")
     End Sub
     'Z数
@@ -290,37 +289,37 @@ Partial Public Class frmMain
         Dim lo5 As Long = 0
         Dim lo6 As Long = 0
 
-        ' "= Nothing" is true for an empty string, so a blank box counts as 0. Any other text that
-        ' will not convert throws from here.
+        ' "= Nothing" is true for an empty string, so a blank box counts as 0, and so does text
+        ' that will not convert, such as a lone "-".
         If txt2TK.Text = Nothing Then
             lo1 = 0
         Else
-            lo1 = txt2TK.Text
+            lo1 = toLng(txt2TK.Text)
         End If
         If txtDsK.Text = Nothing Then
             lo2 = 0
         Else
-            lo2 = txtDsK.Text
+            lo2 = toLng(txtDsK.Text)
         End If
         If txtBsK.Text = Nothing Then
             lo3 = 0
         Else
-            lo3 = txtBsK.Text
+            lo3 = toLng(txtBsK.Text)
         End If
         If txtSiK.Text = Nothing Then
             lo4 = 0
         Else
-            lo4 = txtSiK.Text
+            lo4 = toLng(txtSiK.Text)
         End If
         If txtBwK.Text = Nothing Then
             lo5 = 0
         Else
-            lo5 = txtBwK.Text
+            lo5 = toLng(txtBwK.Text)
         End If
         If txtBkK.Text = Nothing Then
             lo6 = 0
         Else
-            lo6 = txtBkK.Text
+            lo6 = toLng(txtBkK.Text)
         End If
         ' Example: 1,000 + 0 + 500 + 0 + 250 + 0 = 1,750.
         Return lo1 + lo2 + lo3 + lo4 + lo5 + lo6
@@ -331,21 +330,21 @@ Partial Public Class frmMain
         Dim lo2 As Long = 0
         Dim lo3 As Long = 0
 
-        ' Blank counts as 0. As in sumFs, non-numeric text is not caught.
+        ' Blank and non-numeric text count as 0, as in sumFs.
         If txtKksK.Text = Nothing Then
             lo1 = 0
         Else
-            lo1 = txtKksK.Text
+            lo1 = toLng(txtKksK.Text)
         End If
         If txtTipK.Text = Nothing Then
             lo2 = 0
         Else
-            lo2 = txtTipK.Text
+            lo2 = toLng(txtTipK.Text)
         End If
         If txt2KsK.Text = Nothing Then
             lo3 = 0
         Else
-            lo3 = txt2KsK.Text
+            lo3 = toLng(txt2KsK.Text)
         End If
         Return lo1 + lo2 + lo3
     End Function
@@ -362,22 +361,22 @@ Partial Public Class frmMain
         If txtDsZ.Text = Nothing Then
             lo1 = 0
         Else
-            lo1 = txtDsZ.Text
+            lo1 = toLng(txtDsZ.Text)
         End If
         If txtBsZ.Text = Nothing Then
             lo2 = 0
         Else
-            lo2 = txtBsZ.Text
+            lo2 = toLng(txtBsZ.Text)
         End If
         If txtSlZ.Text = Nothing Then
             lo3 = 0
         Else
-            lo3 = txtSlZ.Text
+            lo3 = toLng(txtSlZ.Text)
         End If
         If txtBwZ.Text = Nothing Then
             lo4 = 0
         Else
-            lo4 = txtBwZ.Text
+            lo4 = toLng(txtBwZ.Text)
         End If
         Return lo1 + lo2 + lo3 + lo4
 
@@ -423,10 +422,12 @@ Partial Public Class frmMain
         If sColmn = 10 Then
             For i = 0 To sRows - 1
 
-                ' Both cells share one Try. If column 8 fails, that row's column 10 is skipped. If
-                ' only column 10 fails, column 8 has already been added.
+                ' Each cell has its own Try, so a cell that fails to convert leaves out only itself.
                 Try
                     losump = losump + CLng(dgvP.Item(8, i).Value)
+                Catch ex As Exception
+                End Try
+                Try
                     lozr = lozr + CLng(dgvP.Item(10, i).Value)
                 Catch ex As Exception
                 End Try

@@ -54,14 +54,14 @@ Partial Public Class frmMain
             agsHdai.GetText(sztmp, 1, T_RR)
 
             If sztmp = "" Then
-                ' txtRR must hold an integer. The Catch falls back to it again without a guard, so
-                ' a non-numeric txtRR throws out of stPrn.
+                ' txtRR should hold an integer. If it does not, the Catch reads it again through
+                ' toLng, which gives 0 for text that will not convert.
                 g_Denpyo.RRate = CInt(txtRR.Text)
             Else
                 g_Denpyo.RRate = CInt(sztmp)
             End If
         Catch ex As Exception
-            g_Denpyo.RRate = CInt(txtRR.Text)
+            g_Denpyo.RRate = toLng(txtRR.Text)
         Finally
             ' Cleared after each read because sztmp is reused, so a value from one cell cannot
             ' carry into the next field's check or conversion.
@@ -74,13 +74,13 @@ Partial Public Class frmMain
             agsHdai.GetText(sztmp, 1, T_PR)
 
             If sztmp = "" Then
-                ' txtPR must hold an integer for the same reason as txtRR above.
+                ' txtPR is read the same way as txtRR above.
                 g_Denpyo.PRate = CInt(txtPR.Text)
             Else
                 g_Denpyo.PRate = CInt(sztmp)
             End If
         Catch ex As Exception
-            g_Denpyo.PRate = CInt(txtPR.Text)
+            g_Denpyo.PRate = toLng(txtPR.Text)
         Finally
             sztmp = Nothing
         End Try
@@ -89,13 +89,13 @@ Partial Public Class frmMain
         Try
             agsHdai.GetText(sztmp, 1, T_SZ)
             If sztmp = "" Then
-                ' txtTax must hold an integer for the same reason as txtRR above.
+                ' txtTax is read the same way as txtRR above.
                 g_Denpyo.SZei = CInt(txtTax.Text)
             Else
                 g_Denpyo.SZei = CInt(sztmp)
             End If
         Catch ex As Exception
-            g_Denpyo.SZei = CInt(txtTax.Text)
+            g_Denpyo.SZei = toLng(txtTax.Text)
         Finally
             sztmp = Nothing
         End Try
@@ -647,10 +647,10 @@ Partial Public Class frmMain
                     iRec = iRec.Replace("""", """""")
                 End If
                 If col = wdg.Columns.Count - 1 Then
-                    sTmp = sTmp + vq + wdg.Columns(col).HeaderText + vq
+                    sTmp = sTmp + vq + iRec + vq
                 Else
                     'カンマ付きの項目
-                    sTmp = sTmp + vq + wdg.Columns(col).HeaderText + vqc
+                    sTmp = sTmp + vq + iRec + vqc
                 End If
             Next
             'CSVファイルに書き込む

@@ -79,6 +79,10 @@ Public Class EstimateTests
 
             f.Button6.PerformClick()
             Assert.Equal(2, f.dgvMSI.RowCount)
+
+            f.txtRR.Text = ""    ' a blank labour rate in the shop settings falls back to 0
+            f.Button6.PerformClick()
+            Assert.Equal(0, g_Denpyo.RRate)
         End Using
     End Sub
 
@@ -100,11 +104,21 @@ Public Class EstimateTests
             f.txtTipS.Text = "1"
             Priv(f.txtTipS, "OnLeave", EventArgs.Empty)
             Assert.Equal("7,000", f.agsSubTotal.GetText2(7, 1, ""))
+            f.chk2SS.Checked = True
+            f.txt2SS.Text = "0.5"
+            Priv(f.txt2SS, "OnLeave", EventArgs.Empty)
 
             f.Button8.PerformClick()
-            Assert.Equal(2, f.dgvPM.RowCount)
+            Assert.Equal(3, f.dgvPM.RowCount)
             Assert.Equal({"2トーン色", "1.50", "10,500"}, {f.dgvPM(1, 0).Value, f.dgvPM(4, 0).Value, f.dgvPM(5, 0).Value})
             Assert.Equal({"低隠蔽加算割増数値", "1.00", "7,000"}, {f.dgvPM(1, 1).Value, f.dgvPM(4, 1).Value, f.dgvPM(5, 1).Value})
+            Assert.Equal({"２コートソリッド加算割増数値", "0.50", "3,500"}, {f.dgvPM(1, 2).Value, f.dgvPM(4, 2).Value, f.dgvPM(5, 2).Value})
+
+            ' The key filters let a lone minus sign through: each sum counts it as 0
+            f.txtDsK.Text = "-"
+            f.txtTipK.Text = "-"
+            f.txtBwZ.Text = "-"
+            Assert.Equal({"10,500", "3,500", ""}, {f.lblFSum.Text, f.lblKsoSum.Text, f.lblZSUM.Text})
         End Using
     End Sub
 
