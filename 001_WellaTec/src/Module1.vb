@@ -314,8 +314,8 @@ Module Module1
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this deletes nothing. It only clears ReadOnly on the folder tree. It runs
-    ''' after the CP delete above, so it takes effect for the next start.
+    ''' Despite its name, this deletes nothing. It only clears ReadOnly on the folder tree, so that
+    ''' setFolder's delete of the CP folder does not fail on a read-only file.
     ''' </summary>
     Public Sub DeleteDirectory(ByVal dir As String)
         'ReadOnly属性を削除する
@@ -391,11 +391,11 @@ Module Module1
             g_cp_FldN = strFolderPath_CP
 
             ' The CP folder is emptied on every start by deleting and recreating it. A recursive
-            ' delete throws on read-only files, so this step relies on attributes already having
-            ' been cleared.
+            ' delete throws on read-only files, so their attributes are cleared first.
             If Not Directory.Exists(strFolderPath_CP) Then
                 Directory.CreateDirectory(strFolderPath_CP)
             Else
+                DeleteDirectory(strFolderPath_CP)
                 Directory.Delete(strFolderPath_CP, True)
                 Directory.CreateDirectory(strFolderPath_CP)
             End If

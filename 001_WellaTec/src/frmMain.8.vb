@@ -48,6 +48,7 @@ Partial Class frmMain
             End Try
 
         End If
+        d.Dispose()
         d = Nothing
 
     End Sub

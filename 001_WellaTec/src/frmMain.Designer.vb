@@ -3416,7 +3416,7 @@ Partial Class frmMain
         'dlgOpen
         '
         Me.dlgOpen.FileName = "OpenFileDialog1"
-        Me.dlgOpen.Filter = "見積ファイル (*.cp)|*cp"
+        Me.dlgOpen.Filter = "見積ファイル (*.cp)|*.cp"
         '
         'BsBunrui1
         '
