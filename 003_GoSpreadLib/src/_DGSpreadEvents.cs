@@ -7,7 +7,7 @@ namespace GoSpreadLib
     /// Dispatch-only event source (InterfaceType 2): the control raises these by DispId, so each
     /// DispId must match the type library; names and order here do not affect dispatch.
     /// </summary>
-    [ComImport, Guid("BE19789A-869F-4592-B739-069EE26DD6C5"), TypeLibType((short) 0x1000), InterfaceType((short) 2)]
+    [ComImport, Guid("BE19789A-869F-4592-B739-069EE26DD6C5"), TypeLibType(0x1000), InterfaceType(2)]
     public interface _DGSpreadEvents
     {
         /// <summary>

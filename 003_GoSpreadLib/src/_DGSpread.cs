@@ -8,7 +8,7 @@ namespace GoSpreadLib
     /// late-bound through IDispatch.Invoke and the DispId values, not member order, select the
     /// method; changing a DispId breaks the call.
     /// </summary>
-    [Guid("6403A3AE-E35E-44E7-9EE9-F45A1BE6D97A"), ComImport, TypeLibType((short) 0x1000), InterfaceType((short) 2)]
+    [Guid("6403A3AE-E35E-44E7-9EE9-F45A1BE6D97A"), ComImport, TypeLibType(0x1000), InterfaceType(2)]
     public interface _DGSpread
     {
         [DispId(0xfff)]

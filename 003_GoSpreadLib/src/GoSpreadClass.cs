@@ -13,7 +13,7 @@ namespace GoSpreadLib
     /// managed body, so behaviour, ranges and error handling come only from the native side. Events
     /// arrive through the _DGSpreadEvents source interface named in ComSourceInterfaces.
     /// </summary>
-    [TypeLibType(((short)(6)))]
+    [TypeLibType(6)]
     [Guid("ECA07CCB-65A3-4964-83BC-CB20129E1204")]
     [ClassInterface(ClassInterfaceType.None)]
     [ComSourceInterfaces("GoSpreadLib._DGSpreadEvents\0\0")]

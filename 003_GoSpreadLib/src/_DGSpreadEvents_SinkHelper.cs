@@ -88,43 +88,43 @@ namespace GoSpreadLib {
                 this.m_FireMouseUpDelegate(button, shift, x, y);
             }
         }
-        public void BtnClick(int col, int row) {
+        public void BtnClick(int iy, int ix) {
             if ((this.m_BtnClickDelegate != null)) {
-                this.m_BtnClickDelegate(col, row);
+                this.m_BtnClickDelegate(iy, ix);
             }
         }
-        public void ChkClick(int col, int row) {
+        public void ChkClick(int iy, int ix) {
             if ((this.m_ChkClickDelegate != null)) {
-                this.m_ChkClickDelegate(col, row);
+                this.m_ChkClickDelegate(iy, ix);
             }
         }
-        public void CmbSelChanged(int col, int row, int index) {
+        public void CmbSelChanged(int iy, int ix, int nIndex) {
             if ((this.m_CmbSelChangedDelegate != null)) {
-                this.m_CmbSelChangedDelegate(col, row, index);
+                this.m_CmbSelChangedDelegate(iy, ix, nIndex);
             }
         }
-        public void LeaveCell(int col, int row) {
+        public void LeaveCell(int iBefY, int iBefX) {
             if ((this.m_LeaveCellDelegate != null)) {
-                this.m_LeaveCellDelegate(col, row);
+                this.m_LeaveCellDelegate(iBefY, iBefX);
             }
         }
         /// <summary>
-        /// Receives both the cell being left (col, row) and the cell being entered (newCol, newRow)
+        /// Receives both the cell being left (iBefY, iBefX) and the cell being entered (iy, ix)
         /// in a single call.
         /// </summary>
-        public void EnterCell(int col, int row, int newCol, int newRow) {
+        public void EnterCell(int iBefY, int iBefX, int iy, int ix) {
             if ((this.m_EnterCellDelegate != null)) {
-                this.m_EnterCellDelegate(col, row, newCol, newRow);
+                this.m_EnterCellDelegate(iBefY, iBefX, iy, ix);
             }
         }
-        public void ScrollX(int position) {
+        public void ScrollX(int iBaseX) {
             if ((this.m_ScrollXDelegate != null)) {
-                this.m_ScrollXDelegate(position);
+                this.m_ScrollXDelegate(iBaseX);
             }
         }
-        public void ScrollY(int position) {
+        public void ScrollY(int iBaseY) {
             if ((this.m_ScrollYDelegate != null)) {
-                this.m_ScrollYDelegate(position);
+                this.m_ScrollYDelegate(iBaseY);
             }
         }
         /// <summary>

@@ -17,7 +17,7 @@ namespace GoSpreadLib
     /// Managed events of the _DGSpreadEvents source; the runtime serves them on a COM object
     /// through _DGSpreadEvents_EventProvider.
     /// </summary>
-    [ComEventInterface(typeof(_DGSpreadEvents), typeof(_DGSpreadEvents_EventProvider)), TypeLibType((short) 16), ComVisible(false)]
+    [ComEventInterface(typeof(_DGSpreadEvents), typeof(_DGSpreadEvents_EventProvider)), TypeLibType(16), ComVisible(false)]
     public interface _DGSpreadEvents_Event
     {
         event _DGSpreadEvents_FireClickEventHandler FireClick;
@@ -129,13 +129,13 @@ namespace GoSpreadLib
             bool lockTaken = false;
             try
             {
-                Monitor.Enter((object) this, ref lockTaken);
+                Monitor.Enter(this, ref lockTaken);
                 if (this.m_ConnectionPoint == null)
                     return;
                 int count = this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; ++index)
                     this.m_ConnectionPoint.Unadvise(((_DGSpreadEvents_SinkHelper) this.m_aEventSinkHelpers[index]).m_dwCookie);
-                Marshal.ReleaseComObject((object) this.m_ConnectionPoint);
+                Marshal.ReleaseComObject(this.m_ConnectionPoint);
             }
             catch (Exception)
             {
@@ -143,7 +143,7 @@ namespace GoSpreadLib
             finally
             {
                 if (lockTaken)
-                    Monitor.Exit((object) this);
+                    Monitor.Exit(this);
             }
         }
     }

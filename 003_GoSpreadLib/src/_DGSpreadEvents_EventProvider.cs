@@ -35,32 +35,32 @@ namespace GoSpreadLib
     /// </summary>
     private void Init()
     {
-      System.Runtime.InteropServices.ComTypes.IConnectionPoint connectionPointRef = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) null;
+      System.Runtime.InteropServices.ComTypes.IConnectionPoint connectionPointRef = null;
       // The interface ID of the outgoing event interface. It must match the interface the native
       // component fires on, or FindConnectionPoint fails.
       System.Guid riid = new System.Guid(new byte[16]
       {
-        (byte) 154,
-        (byte) 120,
-        (byte) 25,
-        (byte) 190,
-        (byte) 159,
-        (byte) 134,
-        (byte) 146,
-        (byte) 69,
-        (byte) 183,
-        (byte) 57,
-        (byte) 6,
-        (byte) 158,
-        (byte) 226,
-        (byte) 109,
-        (byte) 214,
-        (byte) 197
+        154,
+        120,
+        25,
+        190,
+        159,
+        134,
+        146,
+        69,
+        183,
+        57,
+        6,
+        158,
+        226,
+        109,
+        214,
+        197
       });
       // If this throws, m_ConnectionPoint stays null and no list is created, so the subscription
       // is not recorded.
       this.m_ConnectionPointContainer.FindConnectionPoint(ref riid, out connectionPointRef);
-      this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) connectionPointRef;
+      this.m_ConnectionPoint = connectionPointRef;
       this.m_aEventSinkHelpers = new System.Collections.ArrayList();
     }
 
@@ -78,29 +78,29 @@ namespace GoSpreadLib
         // The lockTaken form lets the finally block release the monitor only if it was actually
         // acquired. Every add and remove locks this instance, so Init, the list and the release of
         // the connection point never run concurrently.
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         // Opens the connection on the first subscription, or again after the last subscription
         // released it.
         if (this.m_ConnectionPoint == null)
           this.Init();
-        _DGSpreadEvents_SinkHelper classWithStateP = new _DGSpreadEvents_SinkHelper();
+        _DGSpreadEvents_SinkHelper helper = new _DGSpreadEvents_SinkHelper();
         int pdwCookie = 0;
         // If Advise throws, the helper is never stored, so the list holds only helpers that got a
         // cookie.
-        this.m_ConnectionPoint.Advise((object) (_DGSpreadEvents_SinkHelper) classWithStateP, out pdwCookie);
+        this.m_ConnectionPoint.Advise(helper, out pdwCookie);
         // The cookie is the only key Unadvise accepts, so it is kept on the helper for the
         // matching remove.
-        classWithStateP.m_dwCookie = pdwCookie;
-        classWithStateP.m_FireClickDelegate = handler;
+        helper.m_dwCookie = pdwCookie;
+        helper.m_FireClickDelegate = handler;
         // The list position of a helper has no meaning; remove scans it linearly.
-        this.m_aEventSinkHelpers.Add((object) (_DGSpreadEvents_SinkHelper) classWithStateP);
+        this.m_aEventSinkHelpers.Add(helper);
       }
       finally
       {
         // Release happens only if Enter succeeded, which keeps the monitor balanced when Enter
         // itself throws.
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -115,7 +115,7 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         // A null list means there is no open connection, so there is nothing to unadvise.
         if (this.m_aEventSinkHelpers == null)
           return;
@@ -131,7 +131,7 @@ namespace GoSpreadLib
           _DGSpreadEvents_SinkHelper eventSinkHelper = (_DGSpreadEvents_SinkHelper) this.m_aEventSinkHelpers[index];
           // Delegates compare by target and method. An equal handler built from the same method
           // and object matches even if it is a different delegate instance.
-          if (eventSinkHelper.m_FireClickDelegate == null || !((MulticastDelegate) eventSinkHelper.m_FireClickDelegate).Equals((object) handler))
+          if (eventSinkHelper.m_FireClickDelegate == null || !eventSinkHelper.m_FireClickDelegate.Equals(handler))
           {
             ++index;
             if (index < count)
@@ -150,18 +150,18 @@ namespace GoSpreadLib
             break;
           // This was the last subscription. Releasing here drops this object's reference to the
           // native connection point, so the component is not kept referenced without subscribers.
-          Marshal.ReleaseComObject((object) this.m_ConnectionPoint);
+          Marshal.ReleaseComObject(this.m_ConnectionPoint);
           // Both fields become null together. The next add then sees a null connection point and
           // runs Init, which rebuilds both.
-          this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) null;
-          this.m_aEventSinkHelpers = (System.Collections.ArrayList) null;
+          this.m_ConnectionPoint = null;
+          this.m_aEventSinkHelpers = null;
           break;
         }
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -174,20 +174,20 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_ConnectionPoint == null)
           this.Init();
-        _DGSpreadEvents_SinkHelper classWithStateP = new _DGSpreadEvents_SinkHelper();
+        _DGSpreadEvents_SinkHelper helper = new _DGSpreadEvents_SinkHelper();
         int pdwCookie = 0;
-        this.m_ConnectionPoint.Advise((object) (_DGSpreadEvents_SinkHelper) classWithStateP, out pdwCookie);
-        classWithStateP.m_dwCookie = pdwCookie;
-        classWithStateP.m_FireDblClickDelegate = handler;
-        this.m_aEventSinkHelpers.Add((object) (_DGSpreadEvents_SinkHelper) classWithStateP);
+        this.m_ConnectionPoint.Advise(helper, out pdwCookie);
+        helper.m_dwCookie = pdwCookie;
+        helper.m_FireDblClickDelegate = handler;
+        this.m_aEventSinkHelpers.Add(helper);
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -200,7 +200,7 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_aEventSinkHelpers == null)
           return;
         int count = this.m_aEventSinkHelpers.Count;
@@ -210,7 +210,7 @@ namespace GoSpreadLib
         while (true)
         {
           _DGSpreadEvents_SinkHelper eventSinkHelper = (_DGSpreadEvents_SinkHelper) this.m_aEventSinkHelpers[index];
-          if (eventSinkHelper.m_FireDblClickDelegate == null || !((MulticastDelegate) eventSinkHelper.m_FireDblClickDelegate).Equals((object) handler))
+          if (eventSinkHelper.m_FireDblClickDelegate == null || !eventSinkHelper.m_FireDblClickDelegate.Equals(handler))
           {
             ++index;
             if (index < count)
@@ -221,16 +221,16 @@ namespace GoSpreadLib
           this.m_ConnectionPoint.Unadvise(eventSinkHelper.m_dwCookie);
           if (count > 1)
             break;
-          Marshal.ReleaseComObject((object) this.m_ConnectionPoint);
-          this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) null;
-          this.m_aEventSinkHelpers = (System.Collections.ArrayList) null;
+          Marshal.ReleaseComObject(this.m_ConnectionPoint);
+          this.m_ConnectionPoint = null;
+          this.m_aEventSinkHelpers = null;
           break;
         }
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -242,20 +242,20 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_ConnectionPoint == null)
           this.Init();
-        _DGSpreadEvents_SinkHelper classWithStateP = new _DGSpreadEvents_SinkHelper();
+        _DGSpreadEvents_SinkHelper helper = new _DGSpreadEvents_SinkHelper();
         int pdwCookie = 0;
-        this.m_ConnectionPoint.Advise((object) (_DGSpreadEvents_SinkHelper) classWithStateP, out pdwCookie);
-        classWithStateP.m_dwCookie = pdwCookie;
-        classWithStateP.m_FireKeyDownDelegate = handler;
-        this.m_aEventSinkHelpers.Add((object) (_DGSpreadEvents_SinkHelper) classWithStateP);
+        this.m_ConnectionPoint.Advise(helper, out pdwCookie);
+        helper.m_dwCookie = pdwCookie;
+        helper.m_FireKeyDownDelegate = handler;
+        this.m_aEventSinkHelpers.Add(helper);
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -268,7 +268,7 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_aEventSinkHelpers == null)
           return;
         int count = this.m_aEventSinkHelpers.Count;
@@ -278,7 +278,7 @@ namespace GoSpreadLib
         while (true)
         {
           _DGSpreadEvents_SinkHelper eventSinkHelper = (_DGSpreadEvents_SinkHelper) this.m_aEventSinkHelpers[index];
-          if (eventSinkHelper.m_FireKeyDownDelegate == null || !((MulticastDelegate) eventSinkHelper.m_FireKeyDownDelegate).Equals((object) handler))
+          if (eventSinkHelper.m_FireKeyDownDelegate == null || !eventSinkHelper.m_FireKeyDownDelegate.Equals(handler))
           {
             ++index;
             if (index < count)
@@ -289,16 +289,16 @@ namespace GoSpreadLib
           this.m_ConnectionPoint.Unadvise(eventSinkHelper.m_dwCookie);
           if (count > 1)
             break;
-          Marshal.ReleaseComObject((object) this.m_ConnectionPoint);
-          this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) null;
-          this.m_aEventSinkHelpers = (System.Collections.ArrayList) null;
+          Marshal.ReleaseComObject(this.m_ConnectionPoint);
+          this.m_ConnectionPoint = null;
+          this.m_aEventSinkHelpers = null;
           break;
         }
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -310,20 +310,20 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_ConnectionPoint == null)
           this.Init();
-        _DGSpreadEvents_SinkHelper classWithStateP = new _DGSpreadEvents_SinkHelper();
+        _DGSpreadEvents_SinkHelper helper = new _DGSpreadEvents_SinkHelper();
         int pdwCookie = 0;
-        this.m_ConnectionPoint.Advise((object) (_DGSpreadEvents_SinkHelper) classWithStateP, out pdwCookie);
-        classWithStateP.m_dwCookie = pdwCookie;
-        classWithStateP.m_FireKeyPressDelegate = handler;
-        this.m_aEventSinkHelpers.Add((object) (_DGSpreadEvents_SinkHelper) classWithStateP);
+        this.m_ConnectionPoint.Advise(helper, out pdwCookie);
+        helper.m_dwCookie = pdwCookie;
+        helper.m_FireKeyPressDelegate = handler;
+        this.m_aEventSinkHelpers.Add(helper);
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -336,7 +336,7 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_aEventSinkHelpers == null)
           return;
         int count = this.m_aEventSinkHelpers.Count;
@@ -346,7 +346,7 @@ namespace GoSpreadLib
         while (true)
         {
           _DGSpreadEvents_SinkHelper eventSinkHelper = (_DGSpreadEvents_SinkHelper) this.m_aEventSinkHelpers[index];
-          if (eventSinkHelper.m_FireKeyPressDelegate == null || !((MulticastDelegate) eventSinkHelper.m_FireKeyPressDelegate).Equals((object) handler))
+          if (eventSinkHelper.m_FireKeyPressDelegate == null || !eventSinkHelper.m_FireKeyPressDelegate.Equals(handler))
           {
             ++index;
             if (index < count)
@@ -357,16 +357,16 @@ namespace GoSpreadLib
           this.m_ConnectionPoint.Unadvise(eventSinkHelper.m_dwCookie);
           if (count > 1)
             break;
-          Marshal.ReleaseComObject((object) this.m_ConnectionPoint);
-          this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) null;
-          this.m_aEventSinkHelpers = (System.Collections.ArrayList) null;
+          Marshal.ReleaseComObject(this.m_ConnectionPoint);
+          this.m_ConnectionPoint = null;
+          this.m_aEventSinkHelpers = null;
           break;
         }
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -378,20 +378,20 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_ConnectionPoint == null)
           this.Init();
-        _DGSpreadEvents_SinkHelper classWithStateP = new _DGSpreadEvents_SinkHelper();
+        _DGSpreadEvents_SinkHelper helper = new _DGSpreadEvents_SinkHelper();
         int pdwCookie = 0;
-        this.m_ConnectionPoint.Advise((object) (_DGSpreadEvents_SinkHelper) classWithStateP, out pdwCookie);
-        classWithStateP.m_dwCookie = pdwCookie;
-        classWithStateP.m_FireKeyUpDelegate = handler;
-        this.m_aEventSinkHelpers.Add((object) (_DGSpreadEvents_SinkHelper) classWithStateP);
+        this.m_ConnectionPoint.Advise(helper, out pdwCookie);
+        helper.m_dwCookie = pdwCookie;
+        helper.m_FireKeyUpDelegate = handler;
+        this.m_aEventSinkHelpers.Add(helper);
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -404,7 +404,7 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_aEventSinkHelpers == null)
           return;
         int count = this.m_aEventSinkHelpers.Count;
@@ -414,7 +414,7 @@ namespace GoSpreadLib
         while (true)
         {
           _DGSpreadEvents_SinkHelper eventSinkHelper = (_DGSpreadEvents_SinkHelper) this.m_aEventSinkHelpers[index];
-          if (eventSinkHelper.m_FireKeyUpDelegate == null || !((MulticastDelegate) eventSinkHelper.m_FireKeyUpDelegate).Equals((object) handler))
+          if (eventSinkHelper.m_FireKeyUpDelegate == null || !eventSinkHelper.m_FireKeyUpDelegate.Equals(handler))
           {
             ++index;
             if (index < count)
@@ -425,16 +425,16 @@ namespace GoSpreadLib
           this.m_ConnectionPoint.Unadvise(eventSinkHelper.m_dwCookie);
           if (count > 1)
             break;
-          Marshal.ReleaseComObject((object) this.m_ConnectionPoint);
-          this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) null;
-          this.m_aEventSinkHelpers = (System.Collections.ArrayList) null;
+          Marshal.ReleaseComObject(this.m_ConnectionPoint);
+          this.m_ConnectionPoint = null;
+          this.m_aEventSinkHelpers = null;
           break;
         }
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -446,20 +446,20 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_ConnectionPoint == null)
           this.Init();
-        _DGSpreadEvents_SinkHelper classWithStateP = new _DGSpreadEvents_SinkHelper();
+        _DGSpreadEvents_SinkHelper helper = new _DGSpreadEvents_SinkHelper();
         int pdwCookie = 0;
-        this.m_ConnectionPoint.Advise((object) (_DGSpreadEvents_SinkHelper) classWithStateP, out pdwCookie);
-        classWithStateP.m_dwCookie = pdwCookie;
-        classWithStateP.m_FireMouseDownDelegate = handler;
-        this.m_aEventSinkHelpers.Add((object) (_DGSpreadEvents_SinkHelper) classWithStateP);
+        this.m_ConnectionPoint.Advise(helper, out pdwCookie);
+        helper.m_dwCookie = pdwCookie;
+        helper.m_FireMouseDownDelegate = handler;
+        this.m_aEventSinkHelpers.Add(helper);
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -472,7 +472,7 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_aEventSinkHelpers == null)
           return;
         int count = this.m_aEventSinkHelpers.Count;
@@ -482,7 +482,7 @@ namespace GoSpreadLib
         while (true)
         {
           _DGSpreadEvents_SinkHelper eventSinkHelper = (_DGSpreadEvents_SinkHelper) this.m_aEventSinkHelpers[index];
-          if (eventSinkHelper.m_FireMouseDownDelegate == null || !((MulticastDelegate) eventSinkHelper.m_FireMouseDownDelegate).Equals((object) handler))
+          if (eventSinkHelper.m_FireMouseDownDelegate == null || !eventSinkHelper.m_FireMouseDownDelegate.Equals(handler))
           {
             ++index;
             if (index < count)
@@ -493,16 +493,16 @@ namespace GoSpreadLib
           this.m_ConnectionPoint.Unadvise(eventSinkHelper.m_dwCookie);
           if (count > 1)
             break;
-          Marshal.ReleaseComObject((object) this.m_ConnectionPoint);
-          this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) null;
-          this.m_aEventSinkHelpers = (System.Collections.ArrayList) null;
+          Marshal.ReleaseComObject(this.m_ConnectionPoint);
+          this.m_ConnectionPoint = null;
+          this.m_aEventSinkHelpers = null;
           break;
         }
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -514,20 +514,20 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_ConnectionPoint == null)
           this.Init();
-        _DGSpreadEvents_SinkHelper classWithStateP = new _DGSpreadEvents_SinkHelper();
+        _DGSpreadEvents_SinkHelper helper = new _DGSpreadEvents_SinkHelper();
         int pdwCookie = 0;
-        this.m_ConnectionPoint.Advise((object) (_DGSpreadEvents_SinkHelper) classWithStateP, out pdwCookie);
-        classWithStateP.m_dwCookie = pdwCookie;
-        classWithStateP.m_FireMouseDblClickDelegate = handler;
-        this.m_aEventSinkHelpers.Add((object) (_DGSpreadEvents_SinkHelper) classWithStateP);
+        this.m_ConnectionPoint.Advise(helper, out pdwCookie);
+        helper.m_dwCookie = pdwCookie;
+        helper.m_FireMouseDblClickDelegate = handler;
+        this.m_aEventSinkHelpers.Add(helper);
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -540,7 +540,7 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_aEventSinkHelpers == null)
           return;
         int count = this.m_aEventSinkHelpers.Count;
@@ -550,7 +550,7 @@ namespace GoSpreadLib
         while (true)
         {
           _DGSpreadEvents_SinkHelper eventSinkHelper = (_DGSpreadEvents_SinkHelper) this.m_aEventSinkHelpers[index];
-          if (eventSinkHelper.m_FireMouseDblClickDelegate == null || !((MulticastDelegate) eventSinkHelper.m_FireMouseDblClickDelegate).Equals((object) handler))
+          if (eventSinkHelper.m_FireMouseDblClickDelegate == null || !eventSinkHelper.m_FireMouseDblClickDelegate.Equals(handler))
           {
             ++index;
             if (index < count)
@@ -561,16 +561,16 @@ namespace GoSpreadLib
           this.m_ConnectionPoint.Unadvise(eventSinkHelper.m_dwCookie);
           if (count > 1)
             break;
-          Marshal.ReleaseComObject((object) this.m_ConnectionPoint);
-          this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) null;
-          this.m_aEventSinkHelpers = (System.Collections.ArrayList) null;
+          Marshal.ReleaseComObject(this.m_ConnectionPoint);
+          this.m_ConnectionPoint = null;
+          this.m_aEventSinkHelpers = null;
           break;
         }
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -582,20 +582,20 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_ConnectionPoint == null)
           this.Init();
-        _DGSpreadEvents_SinkHelper classWithStateP = new _DGSpreadEvents_SinkHelper();
+        _DGSpreadEvents_SinkHelper helper = new _DGSpreadEvents_SinkHelper();
         int pdwCookie = 0;
-        this.m_ConnectionPoint.Advise((object) (_DGSpreadEvents_SinkHelper) classWithStateP, out pdwCookie);
-        classWithStateP.m_dwCookie = pdwCookie;
-        classWithStateP.m_FireMouseMoveDelegate = handler;
-        this.m_aEventSinkHelpers.Add((object) (_DGSpreadEvents_SinkHelper) classWithStateP);
+        this.m_ConnectionPoint.Advise(helper, out pdwCookie);
+        helper.m_dwCookie = pdwCookie;
+        helper.m_FireMouseMoveDelegate = handler;
+        this.m_aEventSinkHelpers.Add(helper);
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -608,7 +608,7 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_aEventSinkHelpers == null)
           return;
         int count = this.m_aEventSinkHelpers.Count;
@@ -618,7 +618,7 @@ namespace GoSpreadLib
         while (true)
         {
           _DGSpreadEvents_SinkHelper eventSinkHelper = (_DGSpreadEvents_SinkHelper) this.m_aEventSinkHelpers[index];
-          if (eventSinkHelper.m_FireMouseMoveDelegate == null || !((MulticastDelegate) eventSinkHelper.m_FireMouseMoveDelegate).Equals((object) handler))
+          if (eventSinkHelper.m_FireMouseMoveDelegate == null || !eventSinkHelper.m_FireMouseMoveDelegate.Equals(handler))
           {
             ++index;
             if (index < count)
@@ -629,16 +629,16 @@ namespace GoSpreadLib
           this.m_ConnectionPoint.Unadvise(eventSinkHelper.m_dwCookie);
           if (count > 1)
             break;
-          Marshal.ReleaseComObject((object) this.m_ConnectionPoint);
-          this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) null;
-          this.m_aEventSinkHelpers = (System.Collections.ArrayList) null;
+          Marshal.ReleaseComObject(this.m_ConnectionPoint);
+          this.m_ConnectionPoint = null;
+          this.m_aEventSinkHelpers = null;
           break;
         }
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -650,20 +650,20 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_ConnectionPoint == null)
           this.Init();
-        _DGSpreadEvents_SinkHelper classWithStateP = new _DGSpreadEvents_SinkHelper();
+        _DGSpreadEvents_SinkHelper helper = new _DGSpreadEvents_SinkHelper();
         int pdwCookie = 0;
-        this.m_ConnectionPoint.Advise((object) (_DGSpreadEvents_SinkHelper) classWithStateP, out pdwCookie);
-        classWithStateP.m_dwCookie = pdwCookie;
-        classWithStateP.m_FireMouseUpDelegate = handler;
-        this.m_aEventSinkHelpers.Add((object) (_DGSpreadEvents_SinkHelper) classWithStateP);
+        this.m_ConnectionPoint.Advise(helper, out pdwCookie);
+        helper.m_dwCookie = pdwCookie;
+        helper.m_FireMouseUpDelegate = handler;
+        this.m_aEventSinkHelpers.Add(helper);
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -676,7 +676,7 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_aEventSinkHelpers == null)
           return;
         int count = this.m_aEventSinkHelpers.Count;
@@ -686,7 +686,7 @@ namespace GoSpreadLib
         while (true)
         {
           _DGSpreadEvents_SinkHelper eventSinkHelper = (_DGSpreadEvents_SinkHelper) this.m_aEventSinkHelpers[index];
-          if (eventSinkHelper.m_FireMouseUpDelegate == null || !((MulticastDelegate) eventSinkHelper.m_FireMouseUpDelegate).Equals((object) handler))
+          if (eventSinkHelper.m_FireMouseUpDelegate == null || !eventSinkHelper.m_FireMouseUpDelegate.Equals(handler))
           {
             ++index;
             if (index < count)
@@ -697,16 +697,16 @@ namespace GoSpreadLib
           this.m_ConnectionPoint.Unadvise(eventSinkHelper.m_dwCookie);
           if (count > 1)
             break;
-          Marshal.ReleaseComObject((object) this.m_ConnectionPoint);
-          this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) null;
-          this.m_aEventSinkHelpers = (System.Collections.ArrayList) null;
+          Marshal.ReleaseComObject(this.m_ConnectionPoint);
+          this.m_ConnectionPoint = null;
+          this.m_aEventSinkHelpers = null;
           break;
         }
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -718,20 +718,20 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_ConnectionPoint == null)
           this.Init();
-        _DGSpreadEvents_SinkHelper classWithStateP = new _DGSpreadEvents_SinkHelper();
+        _DGSpreadEvents_SinkHelper helper = new _DGSpreadEvents_SinkHelper();
         int pdwCookie = 0;
-        this.m_ConnectionPoint.Advise((object) (_DGSpreadEvents_SinkHelper) classWithStateP, out pdwCookie);
-        classWithStateP.m_dwCookie = pdwCookie;
-        classWithStateP.m_BtnClickDelegate = handler;
-        this.m_aEventSinkHelpers.Add((object) (_DGSpreadEvents_SinkHelper) classWithStateP);
+        this.m_ConnectionPoint.Advise(helper, out pdwCookie);
+        helper.m_dwCookie = pdwCookie;
+        helper.m_BtnClickDelegate = handler;
+        this.m_aEventSinkHelpers.Add(helper);
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -744,7 +744,7 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_aEventSinkHelpers == null)
           return;
         int count = this.m_aEventSinkHelpers.Count;
@@ -754,7 +754,7 @@ namespace GoSpreadLib
         while (true)
         {
           _DGSpreadEvents_SinkHelper eventSinkHelper = (_DGSpreadEvents_SinkHelper) this.m_aEventSinkHelpers[index];
-          if (eventSinkHelper.m_BtnClickDelegate == null || !((MulticastDelegate) eventSinkHelper.m_BtnClickDelegate).Equals((object) handler))
+          if (eventSinkHelper.m_BtnClickDelegate == null || !eventSinkHelper.m_BtnClickDelegate.Equals(handler))
           {
             ++index;
             if (index < count)
@@ -765,16 +765,16 @@ namespace GoSpreadLib
           this.m_ConnectionPoint.Unadvise(eventSinkHelper.m_dwCookie);
           if (count > 1)
             break;
-          Marshal.ReleaseComObject((object) this.m_ConnectionPoint);
-          this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) null;
-          this.m_aEventSinkHelpers = (System.Collections.ArrayList) null;
+          Marshal.ReleaseComObject(this.m_ConnectionPoint);
+          this.m_ConnectionPoint = null;
+          this.m_aEventSinkHelpers = null;
           break;
         }
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -786,20 +786,20 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_ConnectionPoint == null)
           this.Init();
-        _DGSpreadEvents_SinkHelper classWithStateP = new _DGSpreadEvents_SinkHelper();
+        _DGSpreadEvents_SinkHelper helper = new _DGSpreadEvents_SinkHelper();
         int pdwCookie = 0;
-        this.m_ConnectionPoint.Advise((object) (_DGSpreadEvents_SinkHelper) classWithStateP, out pdwCookie);
-        classWithStateP.m_dwCookie = pdwCookie;
-        classWithStateP.m_ChkClickDelegate = handler;
-        this.m_aEventSinkHelpers.Add((object) (_DGSpreadEvents_SinkHelper) classWithStateP);
+        this.m_ConnectionPoint.Advise(helper, out pdwCookie);
+        helper.m_dwCookie = pdwCookie;
+        helper.m_ChkClickDelegate = handler;
+        this.m_aEventSinkHelpers.Add(helper);
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -812,7 +812,7 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_aEventSinkHelpers == null)
           return;
         int count = this.m_aEventSinkHelpers.Count;
@@ -822,7 +822,7 @@ namespace GoSpreadLib
         while (true)
         {
           _DGSpreadEvents_SinkHelper eventSinkHelper = (_DGSpreadEvents_SinkHelper) this.m_aEventSinkHelpers[index];
-          if (eventSinkHelper.m_ChkClickDelegate == null || !((MulticastDelegate) eventSinkHelper.m_ChkClickDelegate).Equals((object) handler))
+          if (eventSinkHelper.m_ChkClickDelegate == null || !eventSinkHelper.m_ChkClickDelegate.Equals(handler))
           {
             ++index;
             if (index < count)
@@ -833,16 +833,16 @@ namespace GoSpreadLib
           this.m_ConnectionPoint.Unadvise(eventSinkHelper.m_dwCookie);
           if (count > 1)
             break;
-          Marshal.ReleaseComObject((object) this.m_ConnectionPoint);
-          this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) null;
-          this.m_aEventSinkHelpers = (System.Collections.ArrayList) null;
+          Marshal.ReleaseComObject(this.m_ConnectionPoint);
+          this.m_ConnectionPoint = null;
+          this.m_aEventSinkHelpers = null;
           break;
         }
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -854,20 +854,20 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_ConnectionPoint == null)
           this.Init();
-        _DGSpreadEvents_SinkHelper classWithStateP = new _DGSpreadEvents_SinkHelper();
+        _DGSpreadEvents_SinkHelper helper = new _DGSpreadEvents_SinkHelper();
         int pdwCookie = 0;
-        this.m_ConnectionPoint.Advise((object) (_DGSpreadEvents_SinkHelper) classWithStateP, out pdwCookie);
-        classWithStateP.m_dwCookie = pdwCookie;
-        classWithStateP.m_CmbSelChangedDelegate = handler;
-        this.m_aEventSinkHelpers.Add((object) (_DGSpreadEvents_SinkHelper) classWithStateP);
+        this.m_ConnectionPoint.Advise(helper, out pdwCookie);
+        helper.m_dwCookie = pdwCookie;
+        helper.m_CmbSelChangedDelegate = handler;
+        this.m_aEventSinkHelpers.Add(helper);
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -880,7 +880,7 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_aEventSinkHelpers == null)
           return;
         int count = this.m_aEventSinkHelpers.Count;
@@ -890,7 +890,7 @@ namespace GoSpreadLib
         while (true)
         {
           _DGSpreadEvents_SinkHelper eventSinkHelper = (_DGSpreadEvents_SinkHelper) this.m_aEventSinkHelpers[index];
-          if (eventSinkHelper.m_CmbSelChangedDelegate == null || !((MulticastDelegate) eventSinkHelper.m_CmbSelChangedDelegate).Equals((object) handler))
+          if (eventSinkHelper.m_CmbSelChangedDelegate == null || !eventSinkHelper.m_CmbSelChangedDelegate.Equals(handler))
           {
             ++index;
             if (index < count)
@@ -901,16 +901,16 @@ namespace GoSpreadLib
           this.m_ConnectionPoint.Unadvise(eventSinkHelper.m_dwCookie);
           if (count > 1)
             break;
-          Marshal.ReleaseComObject((object) this.m_ConnectionPoint);
-          this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) null;
-          this.m_aEventSinkHelpers = (System.Collections.ArrayList) null;
+          Marshal.ReleaseComObject(this.m_ConnectionPoint);
+          this.m_ConnectionPoint = null;
+          this.m_aEventSinkHelpers = null;
           break;
         }
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -922,20 +922,20 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_ConnectionPoint == null)
           this.Init();
-        _DGSpreadEvents_SinkHelper classWithStateP = new _DGSpreadEvents_SinkHelper();
+        _DGSpreadEvents_SinkHelper helper = new _DGSpreadEvents_SinkHelper();
         int pdwCookie = 0;
-        this.m_ConnectionPoint.Advise((object) (_DGSpreadEvents_SinkHelper) classWithStateP, out pdwCookie);
-        classWithStateP.m_dwCookie = pdwCookie;
-        classWithStateP.m_LeaveCellDelegate = handler;
-        this.m_aEventSinkHelpers.Add((object) (_DGSpreadEvents_SinkHelper) classWithStateP);
+        this.m_ConnectionPoint.Advise(helper, out pdwCookie);
+        helper.m_dwCookie = pdwCookie;
+        helper.m_LeaveCellDelegate = handler;
+        this.m_aEventSinkHelpers.Add(helper);
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -948,7 +948,7 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_aEventSinkHelpers == null)
           return;
         int count = this.m_aEventSinkHelpers.Count;
@@ -958,7 +958,7 @@ namespace GoSpreadLib
         while (true)
         {
           _DGSpreadEvents_SinkHelper eventSinkHelper = (_DGSpreadEvents_SinkHelper) this.m_aEventSinkHelpers[index];
-          if (eventSinkHelper.m_LeaveCellDelegate == null || !((MulticastDelegate) eventSinkHelper.m_LeaveCellDelegate).Equals((object) handler))
+          if (eventSinkHelper.m_LeaveCellDelegate == null || !eventSinkHelper.m_LeaveCellDelegate.Equals(handler))
           {
             ++index;
             if (index < count)
@@ -969,16 +969,16 @@ namespace GoSpreadLib
           this.m_ConnectionPoint.Unadvise(eventSinkHelper.m_dwCookie);
           if (count > 1)
             break;
-          Marshal.ReleaseComObject((object) this.m_ConnectionPoint);
-          this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) null;
-          this.m_aEventSinkHelpers = (System.Collections.ArrayList) null;
+          Marshal.ReleaseComObject(this.m_ConnectionPoint);
+          this.m_ConnectionPoint = null;
+          this.m_aEventSinkHelpers = null;
           break;
         }
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -990,20 +990,20 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_ConnectionPoint == null)
           this.Init();
-        _DGSpreadEvents_SinkHelper classWithStateP = new _DGSpreadEvents_SinkHelper();
+        _DGSpreadEvents_SinkHelper helper = new _DGSpreadEvents_SinkHelper();
         int pdwCookie = 0;
-        this.m_ConnectionPoint.Advise((object) (_DGSpreadEvents_SinkHelper) classWithStateP, out pdwCookie);
-        classWithStateP.m_dwCookie = pdwCookie;
-        classWithStateP.m_EnterCellDelegate = handler;
-        this.m_aEventSinkHelpers.Add((object) (_DGSpreadEvents_SinkHelper) classWithStateP);
+        this.m_ConnectionPoint.Advise(helper, out pdwCookie);
+        helper.m_dwCookie = pdwCookie;
+        helper.m_EnterCellDelegate = handler;
+        this.m_aEventSinkHelpers.Add(helper);
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -1016,7 +1016,7 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_aEventSinkHelpers == null)
           return;
         int count = this.m_aEventSinkHelpers.Count;
@@ -1026,7 +1026,7 @@ namespace GoSpreadLib
         while (true)
         {
           _DGSpreadEvents_SinkHelper eventSinkHelper = (_DGSpreadEvents_SinkHelper) this.m_aEventSinkHelpers[index];
-          if (eventSinkHelper.m_EnterCellDelegate == null || !((MulticastDelegate) eventSinkHelper.m_EnterCellDelegate).Equals((object) handler))
+          if (eventSinkHelper.m_EnterCellDelegate == null || !eventSinkHelper.m_EnterCellDelegate.Equals(handler))
           {
             ++index;
             if (index < count)
@@ -1037,16 +1037,16 @@ namespace GoSpreadLib
           this.m_ConnectionPoint.Unadvise(eventSinkHelper.m_dwCookie);
           if (count > 1)
             break;
-          Marshal.ReleaseComObject((object) this.m_ConnectionPoint);
-          this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) null;
-          this.m_aEventSinkHelpers = (System.Collections.ArrayList) null;
+          Marshal.ReleaseComObject(this.m_ConnectionPoint);
+          this.m_ConnectionPoint = null;
+          this.m_aEventSinkHelpers = null;
           break;
         }
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -1058,20 +1058,20 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_ConnectionPoint == null)
           this.Init();
-        _DGSpreadEvents_SinkHelper classWithStateP = new _DGSpreadEvents_SinkHelper();
+        _DGSpreadEvents_SinkHelper helper = new _DGSpreadEvents_SinkHelper();
         int pdwCookie = 0;
-        this.m_ConnectionPoint.Advise((object) (_DGSpreadEvents_SinkHelper) classWithStateP, out pdwCookie);
-        classWithStateP.m_dwCookie = pdwCookie;
-        classWithStateP.m_ScrollXDelegate = handler;
-        this.m_aEventSinkHelpers.Add((object) (_DGSpreadEvents_SinkHelper) classWithStateP);
+        this.m_ConnectionPoint.Advise(helper, out pdwCookie);
+        helper.m_dwCookie = pdwCookie;
+        helper.m_ScrollXDelegate = handler;
+        this.m_aEventSinkHelpers.Add(helper);
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -1084,7 +1084,7 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_aEventSinkHelpers == null)
           return;
         int count = this.m_aEventSinkHelpers.Count;
@@ -1094,7 +1094,7 @@ namespace GoSpreadLib
         while (true)
         {
           _DGSpreadEvents_SinkHelper eventSinkHelper = (_DGSpreadEvents_SinkHelper) this.m_aEventSinkHelpers[index];
-          if (eventSinkHelper.m_ScrollXDelegate == null || !((MulticastDelegate) eventSinkHelper.m_ScrollXDelegate).Equals((object) handler))
+          if (eventSinkHelper.m_ScrollXDelegate == null || !eventSinkHelper.m_ScrollXDelegate.Equals(handler))
           {
             ++index;
             if (index < count)
@@ -1105,16 +1105,16 @@ namespace GoSpreadLib
           this.m_ConnectionPoint.Unadvise(eventSinkHelper.m_dwCookie);
           if (count > 1)
             break;
-          Marshal.ReleaseComObject((object) this.m_ConnectionPoint);
-          this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) null;
-          this.m_aEventSinkHelpers = (System.Collections.ArrayList) null;
+          Marshal.ReleaseComObject(this.m_ConnectionPoint);
+          this.m_ConnectionPoint = null;
+          this.m_aEventSinkHelpers = null;
           break;
         }
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -1126,20 +1126,20 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_ConnectionPoint == null)
           this.Init();
-        _DGSpreadEvents_SinkHelper classWithStateP = new _DGSpreadEvents_SinkHelper();
+        _DGSpreadEvents_SinkHelper helper = new _DGSpreadEvents_SinkHelper();
         int pdwCookie = 0;
-        this.m_ConnectionPoint.Advise((object) (_DGSpreadEvents_SinkHelper) classWithStateP, out pdwCookie);
-        classWithStateP.m_dwCookie = pdwCookie;
-        classWithStateP.m_ScrollYDelegate = handler;
-        this.m_aEventSinkHelpers.Add((object) (_DGSpreadEvents_SinkHelper) classWithStateP);
+        this.m_ConnectionPoint.Advise(helper, out pdwCookie);
+        helper.m_dwCookie = pdwCookie;
+        helper.m_ScrollYDelegate = handler;
+        this.m_aEventSinkHelpers.Add(helper);
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -1152,7 +1152,7 @@ namespace GoSpreadLib
       bool lockTaken = false;
       try
       {
-        Monitor.Enter((object) this, ref lockTaken);
+        Monitor.Enter(this, ref lockTaken);
         if (this.m_aEventSinkHelpers == null)
           return;
         int count = this.m_aEventSinkHelpers.Count;
@@ -1162,7 +1162,7 @@ namespace GoSpreadLib
         while (true)
         {
           _DGSpreadEvents_SinkHelper eventSinkHelper = (_DGSpreadEvents_SinkHelper) this.m_aEventSinkHelpers[index];
-          if (eventSinkHelper.m_ScrollYDelegate == null || !((MulticastDelegate) eventSinkHelper.m_ScrollYDelegate).Equals((object) handler))
+          if (eventSinkHelper.m_ScrollYDelegate == null || !eventSinkHelper.m_ScrollYDelegate.Equals(handler))
           {
             ++index;
             if (index < count)
@@ -1173,16 +1173,16 @@ namespace GoSpreadLib
           this.m_ConnectionPoint.Unadvise(eventSinkHelper.m_dwCookie);
           if (count > 1)
             break;
-          Marshal.ReleaseComObject((object) this.m_ConnectionPoint);
-          this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) null;
-          this.m_aEventSinkHelpers = (System.Collections.ArrayList) null;
+          Marshal.ReleaseComObject(this.m_ConnectionPoint);
+          this.m_ConnectionPoint = null;
+          this.m_aEventSinkHelpers = null;
           break;
         }
       }
       finally
       {
         if (lockTaken)
-          Monitor.Exit((object) this);
+          Monitor.Exit(this);
       }
     }
 
@@ -1204,10 +1204,10 @@ namespace GoSpreadLib
     {
       // Invoking through reflection dispatches virtually, so this runs the most derived Finalize
       // of this instance, not the empty one on object.
-      typeof(object).GetMethod("Finalize", BindingFlags.Instance | BindingFlags.NonPublic).Invoke((object) this, (object[]) null);
+      typeof(object).GetMethod("Finalize", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(this, null);
       // Without this, the collector would run the finalizer again after Dispose has already run
       // it.
-      GC.SuppressFinalize((object) this);
+      GC.SuppressFinalize(this);
     }
   }
 }
