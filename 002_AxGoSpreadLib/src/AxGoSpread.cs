@@ -106,8 +106,7 @@ namespace AxGoSpreadLib
 			}
 			// The bool result comes straight from the control. The wrappers never inspect it, so
 			// callers must check it themselves. The same holds for every bool-returning member.
-			bool __retVal = ocx.CopyFormat(iDestY, iDestX, iSrcY1, iSrcX1, iSrcY2, iSrcX2);
-			return __retVal;
+			return ocx.CopyFormat(iDestY, iDestX, iSrcY1, iSrcX1, iSrcY2, iSrcX2);
 		}
 		public virtual bool SetAutoCopyFormatBaseRow(int iSrcY)
 		{
@@ -115,8 +114,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetAutoCopyFormatBaseRow", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetAutoCopyFormatBaseRow(iSrcY);
-			return __retVal;
+			return ocx.SetAutoCopyFormatBaseRow(iSrcY);
 		}
 		/// <summary>
 		/// Unlike the cell methods, which take row (iy) before column (ix), this takes the point as
@@ -128,8 +126,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetCellXFromPoint", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetCellXFromPoint(ix, iy);
-			return __retVal;
+			return ocx.GetCellXFromPoint(ix, iy);
 		}
 		/// <summary>
 		/// Same point order as GetCellXFromPoint: x first, then y.
@@ -140,8 +137,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetCellYFromPoint", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetCellYFromPoint(ix, iy);
-			return __retVal;
+			return ocx.GetCellYFromPoint(ix, iy);
 		}
 		/// <summary>
 		/// Cell members take the row index before the column index throughout, for example (iy,
@@ -153,8 +149,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetCellType", ActiveXInvokeKind.MethodInvoke);
 			}
-			GoSpreadLib.ECellType __retVal = ocx.GetCellType(iy, ix);
-			return __retVal;
+			return ocx.GetCellType(iy, ix);
 		}
 		/// <summary>
 		/// The range corners are given as (iy1, ix1) and (iy2, ix2), row first in each pair.
@@ -165,8 +160,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("ClearRange", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.ClearRange(iy1, ix1, iy2, ix2);
-			return __retVal;
+			return ocx.ClearRange(iy1, ix1, iy2, ix2);
 		}
 		public virtual bool DeleteRow(int iy)
 		{
@@ -174,8 +168,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("DeleteRow", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.DeleteRow(iy);
-			return __retVal;
+			return ocx.DeleteRow(iy);
 		}
 		public virtual bool DeleteCol(int ix)
 		{
@@ -183,8 +176,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("DeleteCol", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.DeleteCol(ix);
-			return __retVal;
+			return ocx.DeleteCol(ix);
 		}
 		public virtual bool InsertRow(int iy)
 		{
@@ -192,8 +184,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("InsertRow", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.InsertRow(iy);
-			return __retVal;
+			return ocx.InsertRow(iy);
 		}
 		public virtual bool InsertCol(int ix)
 		{
@@ -201,8 +192,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("InsertCol", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.InsertCol(ix);
-			return __retVal;
+			return ocx.InsertCol(ix);
 		}
 		public virtual bool SetReadOnly(int iy, int ix, bool bReadOnly)
 		{
@@ -210,8 +200,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetReadOnly", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetReadOnly(iy, ix, bReadOnly);
-			return __retVal;
+			return ocx.SetReadOnly(iy, ix, bReadOnly);
 		}
 		/// <summary>
 		/// Both arguments are row indexes.
@@ -222,8 +211,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SwapRow", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SwapRow(iy1, iy2);
-			return __retVal;
+			return ocx.SwapRow(iy1, iy2);
 		}
 		public virtual bool SetPicture(int iy, int ix, object pPicture)
 		{
@@ -231,8 +219,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetPicture", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetPicture(iy, ix, pPicture);
-			return __retVal;
+			return ocx.SetPicture(iy, ix, pPicture);
 		}
 		public virtual bool SetPictureStretch(int iy, int ix, bool bStretch)
 		{
@@ -240,8 +227,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetPictureStretch", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetPictureStretch(iy, ix, bStretch);
-			return __retVal;
+			return ocx.SetPictureStretch(iy, ix, bStretch);
 		}
 		public virtual bool SetCopyText(int iy, int ix, string pStr)
 		{
@@ -249,8 +235,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetCopyText", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetCopyText(iy, ix, pStr);
-			return __retVal;
+			return ocx.SetCopyText(iy, ix, pStr);
 		}
 		public virtual string GetCopyText(int iy, int ix)
 		{
@@ -258,8 +243,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetCopyText", ActiveXInvokeKind.MethodInvoke);
 			}
-			string __retVal = ocx.GetCopyText(iy, ix);
-			return __retVal;
+			return ocx.GetCopyText(iy, ix);
 		}
 		public virtual bool SetDefaultMenu(GoSpreadLib.EDefaultMenuType eMenuType)
 		{
@@ -267,8 +251,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetDefaultMenu", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetDefaultMenu(eMenuType);
-			return __retVal;
+			return ocx.SetDefaultMenu(eMenuType);
 		}
 		/// <summary>
 		/// The range corners are given row first, as in ClearRange.
@@ -279,8 +262,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("CopyTextToClipboard", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.CopyTextToClipboard(iy1, ix1, iy2, ix2);
-			return __retVal;
+			return ocx.CopyTextToClipboard(iy1, ix1, iy2, ix2);
 		}
 		public virtual bool AutoAdjustColWidth(int ix1, int nSpace)
 		{
@@ -288,8 +270,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("AutoAdjustColWidth", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.AutoAdjustColWidth(ix1, nSpace);
-			return __retVal;
+			return ocx.AutoAdjustColWidth(ix1, nSpace);
 		}
 		public virtual int GetScreenBaseX1()
 		{
@@ -297,8 +278,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetScreenBaseX1", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetScreenBaseX1();
-			return __retVal;
+			return ocx.GetScreenBaseX1();
 		}
 		public virtual int GetScreenBaseY1()
 		{
@@ -306,8 +286,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetScreenBaseY1", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetScreenBaseY1();
-			return __retVal;
+			return ocx.GetScreenBaseY1();
 		}
 		public virtual bool SetDecorateChar(int iy, int ix, bool bDecorate)
 		{
@@ -315,8 +294,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetDecorateChar", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetDecorateChar(iy, ix, bDecorate);
-			return __retVal;
+			return ocx.SetDecorateChar(iy, ix, bDecorate);
 		}
 		public virtual bool IsDecorateChar(int iy, int ix)
 		{
@@ -324,8 +302,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("IsDecorateChar", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.IsDecorateChar(iy, ix);
-			return __retVal;
+			return ocx.IsDecorateChar(iy, ix);
 		}
 		public virtual void AboutBox()
 		{
@@ -345,8 +322,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetText", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.GetText(ref pBuf, iy, ix);
-			return __retVal;
+			return ocx.GetText(ref pBuf, iy, ix);
 		}
 		public virtual bool SetText(int iy, int ix, string pBuf)
 		{
@@ -354,8 +330,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetText", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetText(iy, ix, pBuf);
-			return __retVal;
+			return ocx.SetText(iy, ix, pBuf);
 		}
 		public virtual bool SetMaxRows(int nMaxRows)
 		{
@@ -363,8 +338,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetMaxRows", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetMaxRows(nMaxRows);
-			return __retVal;
+			return ocx.SetMaxRows(nMaxRows);
 		}
 		public virtual bool SetMaxCols(int nMaxCols)
 		{
@@ -372,8 +346,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetMaxCols", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetMaxCols(nMaxCols);
-			return __retVal;
+			return ocx.SetMaxCols(nMaxCols);
 		}
 		public virtual int GetMaxRows()
 		{
@@ -381,8 +354,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetMaxRows", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetMaxRows();
-			return __retVal;
+			return ocx.GetMaxRows();
 		}
 		public virtual int GetMaxCols()
 		{
@@ -390,8 +362,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetMaxCols", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetMaxCols();
-			return __retVal;
+			return ocx.GetMaxCols();
 		}
 		/// <summary>
 		/// The file name is passed through as given. No path check or existence test is done here.
@@ -402,8 +373,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SaveBinarySerialize", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SaveBinarySerialize(pFileName);
-			return __retVal;
+			return ocx.SaveBinarySerialize(pFileName);
 		}
 		/// <summary>
 		/// The file name is passed through as given. Success or failure is reported only by the
@@ -415,8 +385,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("LoadBinarySerialize", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.LoadBinarySerialize(pFileName);
-			return __retVal;
+			return ocx.LoadBinarySerialize(pFileName);
 		}
 		public virtual bool IsCheck(int iy, int ix)
 		{
@@ -424,8 +393,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("IsCheck", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.IsCheck(iy, ix);
-			return __retVal;
+			return ocx.IsCheck(iy, ix);
 		}
 		public virtual bool SetCheck(int iy, int ix, bool bCheck)
 		{
@@ -433,8 +401,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetCheck", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetCheck(iy, ix, bCheck);
-			return __retVal;
+			return ocx.SetCheck(iy, ix, bCheck);
 		}
 		public virtual bool SetCellType(int iy, int ix, GoSpreadLib.ECellType eCellType)
 		{
@@ -442,8 +409,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetCellType", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetCellType(iy, ix, eCellType);
-			return __retVal;
+			return ocx.SetCellType(iy, ix, eCellType);
 		}
 		public virtual bool ResetString(int iy, int ix)
 		{
@@ -451,8 +417,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("ResetString", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.ResetString(iy, ix);
-			return __retVal;
+			return ocx.ResetString(iy, ix);
 		}
 		public virtual bool AddString(int iy, int ix, string pString)
 		{
@@ -460,8 +425,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("AddString", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.AddString(iy, ix, pString);
-			return __retVal;
+			return ocx.AddString(iy, ix, pString);
 		}
 		public virtual int GetCMBCurSel(int iy, int ix)
 		{
@@ -469,8 +433,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetCMBCurSel", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetCMBCurSel(iy, ix);
-			return __retVal;
+			return ocx.GetCMBCurSel(iy, ix);
 		}
 		public virtual bool SetCMBCurSel(int iy, int ix, int nIndex)
 		{
@@ -478,8 +441,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetCMBCurSel", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetCMBCurSel(iy, ix, nIndex);
-			return __retVal;
+			return ocx.SetCMBCurSel(iy, ix, nIndex);
 		}
 		public virtual int GetCurRow()
 		{
@@ -487,8 +449,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetCurRow", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetCurRow();
-			return __retVal;
+			return ocx.GetCurRow();
 		}
 		public virtual int GetCurCol()
 		{
@@ -496,8 +457,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetCurCol", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetCurCol();
-			return __retVal;
+			return ocx.GetCurCol();
 		}
 		public virtual bool SelectCell(int iy, int ix)
 		{
@@ -505,8 +465,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SelectCell", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SelectCell(iy, ix);
-			return __retVal;
+			return ocx.SelectCell(iy, ix);
 		}
 		/// <summary>
 		/// Width is a Single and is passed to the control without conversion or range checks.
@@ -517,8 +476,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetColWidth", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetColWidth(ix, dWidth);
-			return __retVal;
+			return ocx.SetColWidth(ix, dWidth);
 		}
 		/// <summary>
 		/// Height is a Single and is passed to the control without conversion or range checks.
@@ -529,8 +487,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetRowHeight", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetRowHeight(iy, dHeight);
-			return __retVal;
+			return ocx.SetRowHeight(iy, dHeight);
 		}
 		public virtual System.Single GetColWidth(int ix)
 		{
@@ -538,8 +495,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetColWidth", ActiveXInvokeKind.MethodInvoke);
 			}
-			System.Single __retVal = (System.Single) ocx.GetColWidth(ix);
-			return __retVal;
+			return ocx.GetColWidth(ix);
 		}
 		public virtual System.Single GetRowHeight(int iy)
 		{
@@ -547,8 +503,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetRowHeight", ActiveXInvokeKind.MethodInvoke);
 			}
-			System.Single __retVal = (System.Single) ocx.GetRowHeight(iy);
-			return __retVal;
+			return ocx.GetRowHeight(iy);
 		}
 		/// <summary>
 		/// The colour is given as three separate components. SetBackColor takes one int value
@@ -560,8 +515,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetBackColorRGB", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetBackColorRGB(iy, ix, nR, nG, nB);
-			return __retVal;
+			return ocx.SetBackColorRGB(iy, ix, nR, nG, nB);
 		}
 		public virtual bool SetBackColor(int iy, int ix, int nRGB)
 		{
@@ -569,8 +523,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetBackColor", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetBackColor(iy, ix, nRGB);
-			return __retVal;
+			return ocx.SetBackColor(iy, ix, nRGB);
 		}
 		public virtual int GetBackColor(int iy, int ix)
 		{
@@ -578,8 +531,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetBackColor", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetBackColor(iy, ix);
-			return __retVal;
+			return ocx.GetBackColor(iy, ix);
 		}
 		public virtual bool ShowScrollBarX(bool bShow)
 		{
@@ -587,8 +539,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("ShowScrollBarX", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.ShowScrollBarX(bShow);
-			return __retVal;
+			return ocx.ShowScrollBarX(bShow);
 		}
 		public virtual bool ShowScrollBarY(bool bShow)
 		{
@@ -596,8 +547,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("ShowScrollBarY", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.ShowScrollBarY(bShow);
-			return __retVal;
+			return ocx.ShowScrollBarY(bShow);
 		}
 		public virtual bool IsShowScrollBarX()
 		{
@@ -605,8 +555,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("IsShowScrollBarX", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.IsShowScrollBarX();
-			return __retVal;
+			return ocx.IsShowScrollBarX();
 		}
 		public virtual bool IsShowScrollBarY()
 		{
@@ -614,8 +563,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("IsShowScrollBarY", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.IsShowScrollBarY();
-			return __retVal;
+			return ocx.IsShowScrollBarY();
 		}
 		public virtual bool SetEditSpreadDataMode(bool __MIDL___DGSpread0000)
 		{
@@ -623,8 +571,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetEditSpreadDataMode", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetEditSpreadDataMode(__MIDL___DGSpread0000);
-			return __retVal;
+			return ocx.SetEditSpreadDataMode(__MIDL___DGSpread0000);
 		}
 		/// <summary>
 		/// pRetStr is filled by the control for entry nIndex of the combo cell at (iy, ix).
@@ -635,8 +582,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetCMBString", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.GetCMBString(ref pRetStr, iy, ix, nIndex);
-			return __retVal;
+			return ocx.GetCMBString(ref pRetStr, iy, ix, nIndex);
 		}
 		public virtual int GetCMBStringCount(int iy, int ix)
 		{
@@ -644,8 +590,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetCMBStringCount", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetCMBStringCount(iy, ix);
-			return __retVal;
+			return ocx.GetCMBStringCount(iy, ix);
 		}
 		public virtual bool IsTitleSelectionX(int iy, int ix)
 		{
@@ -653,8 +598,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("IsTitleSelectionX", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.IsTitleSelectionX(iy, ix);
-			return __retVal;
+			return ocx.IsTitleSelectionX(iy, ix);
 		}
 		public virtual bool IsTitleSelectionY(int iy, int ix)
 		{
@@ -662,8 +606,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("IsTitleSelectionY", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.IsTitleSelectionY(iy, ix);
-			return __retVal;
+			return ocx.IsTitleSelectionY(iy, ix);
 		}
 		public virtual bool SetTitleSelectionX(int iy, int ix, bool bNumering_)
 		{
@@ -671,8 +614,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetTitleSelectionX", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetTitleSelectionX(iy, ix, bNumering_);
-			return __retVal;
+			return ocx.SetTitleSelectionX(iy, ix, bNumering_);
 		}
 		public virtual bool SetTitleSelectionY(int iy, int ix, bool bNumering_)
 		{
@@ -680,8 +622,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetTitleSelectionY", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetTitleSelectionY(iy, ix, bNumering_);
-			return __retVal;
+			return ocx.SetTitleSelectionY(iy, ix, bNumering_);
 		}
 		public virtual int GetSelectCellX1()
 		{
@@ -689,8 +630,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetSelectCellX1", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetSelectCellX1();
-			return __retVal;
+			return ocx.GetSelectCellX1();
 		}
 		public virtual int GetSelectCellY1()
 		{
@@ -698,8 +638,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetSelectCellY1", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetSelectCellY1();
-			return __retVal;
+			return ocx.GetSelectCellY1();
 		}
 		public virtual int GetSelectCellX2()
 		{
@@ -707,8 +646,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetSelectCellX2", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetSelectCellX2();
-			return __retVal;
+			return ocx.GetSelectCellX2();
 		}
 		public virtual int GetSelectCellY2()
 		{
@@ -716,8 +654,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetSelectCellY2", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetSelectCellY2();
-			return __retVal;
+			return ocx.GetSelectCellY2();
 		}
 		/// <summary>
 		/// The selection corners are given row first, as (iy1, ix1) and (iy2, ix2).
@@ -728,8 +665,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetSelectCell", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetSelectCell(iy1, ix1, iy2, ix2);
-			return __retVal;
+			return ocx.SetSelectCell(iy1, ix1, iy2, ix2);
 		}
 		public virtual bool ResetSelectCell()
 		{
@@ -737,8 +673,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("ResetSelectCell", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.ResetSelectCell();
-			return __retVal;
+			return ocx.ResetSelectCell();
 		}
 		public virtual bool SetCellFontName(int iy, int ix, string pFontName)
 		{
@@ -746,8 +681,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetCellFontName", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetCellFontName(iy, ix, pFontName);
-			return __retVal;
+			return ocx.SetCellFontName(iy, ix, pFontName);
 		}
 		public virtual bool SetCellFontSizeX10(int iy, int ix, int nFontSize)
 		{
@@ -755,8 +689,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetCellFontSizeX10", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetCellFontSizeX10(iy, ix, nFontSize);
-			return __retVal;
+			return ocx.SetCellFontSizeX10(iy, ix, nFontSize);
 		}
 		public virtual string GetCellFontName(int iy, int ix)
 		{
@@ -764,8 +697,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetCellFontName", ActiveXInvokeKind.MethodInvoke);
 			}
-			string __retVal = ocx.GetCellFontName(iy, ix);
-			return __retVal;
+			return ocx.GetCellFontName(iy, ix);
 		}
 		public virtual int GetCellFontSizeX10(int iy, int ix)
 		{
@@ -773,8 +705,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetCellFontSizeX10", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetCellFontSizeX10(iy, ix);
-			return __retVal;
+			return ocx.GetCellFontSizeX10(iy, ix);
 		}
 		public virtual bool IsCellDefaultFontName(int iy, int ix)
 		{
@@ -782,8 +713,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("IsCellDefaultFontName", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.IsCellDefaultFontName(iy, ix);
-			return __retVal;
+			return ocx.IsCellDefaultFontName(iy, ix);
 		}
 		/// <summary>
 		/// The colour is given as three separate components. SetForeColor takes one int value
@@ -795,8 +725,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetForeColorRGB", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetForeColorRGB(iy, ix, nR, nG, nB);
-			return __retVal;
+			return ocx.SetForeColorRGB(iy, ix, nR, nG, nB);
 		}
 		public virtual bool SetForeColor(int iy, int ix, int nRGB)
 		{
@@ -804,8 +733,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetForeColor", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetForeColor(iy, ix, nRGB);
-			return __retVal;
+			return ocx.SetForeColor(iy, ix, nRGB);
 		}
 		public virtual int GetForeColor(int iy, int ix)
 		{
@@ -813,8 +741,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetForeColor", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetForeColor(iy, ix);
-			return __retVal;
+			return ocx.GetForeColor(iy, ix);
 		}
 		public virtual bool SetDefaultFont(string pFontName, int nFontSize)
 		{
@@ -822,8 +749,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetDefaultFont", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetDefaultFont(pFontName, nFontSize);
-			return __retVal;
+			return ocx.SetDefaultFont(pFontName, nFontSize);
 		}
 		public virtual string GetDefaultFontName()
 		{
@@ -831,8 +757,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetDefaultFontName", ActiveXInvokeKind.MethodInvoke);
 			}
-			string __retVal = ocx.GetDefaultFontName();
-			return __retVal;
+			return ocx.GetDefaultFontName();
 		}
 		public virtual int GetDefaultFontSizeX10()
 		{
@@ -840,8 +765,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetDefaultFontSizeX10", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetDefaultFontSizeX10();
-			return __retVal;
+			return ocx.GetDefaultFontSizeX10();
 		}
 		/// <summary>
 		/// Takes a starting row and a count. SetFixCols takes the same pair for columns.
@@ -852,8 +776,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetFixRows", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetFixRows(nBeginY, nLenY);
-			return __retVal;
+			return ocx.SetFixRows(nBeginY, nLenY);
 		}
 		public virtual bool SetFixCols(int nBeginX, int nLenX)
 		{
@@ -861,8 +784,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetFixCols", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetFixCols(nBeginX, nLenX);
-			return __retVal;
+			return ocx.SetFixCols(nBeginX, nLenX);
 		}
 		public virtual int GetFixBeginRow()
 		{
@@ -870,8 +792,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetFixBeginRow", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetFixBeginRow();
-			return __retVal;
+			return ocx.GetFixBeginRow();
 		}
 		public virtual int GetFixBeginCol()
 		{
@@ -879,8 +800,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetFixBeginCol", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetFixBeginCol();
-			return __retVal;
+			return ocx.GetFixBeginCol();
 		}
 		public virtual int GetFixRowLen()
 		{
@@ -888,8 +808,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetFixRowLen", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetFixRowLen();
-			return __retVal;
+			return ocx.GetFixRowLen();
 		}
 		public virtual int GetFixColLen()
 		{
@@ -897,8 +816,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetFixColLen", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetFixColLen();
-			return __retVal;
+			return ocx.GetFixColLen();
 		}
 		public virtual int GetScreenLeftTopX()
 		{
@@ -906,8 +824,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetScreenLeftTopX", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetScreenLeftTopX();
-			return __retVal;
+			return ocx.GetScreenLeftTopX();
 		}
 		public virtual int GetScreenLeftTopY()
 		{
@@ -915,8 +832,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetScreenLeftTopY", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetScreenLeftTopY();
-			return __retVal;
+			return ocx.GetScreenLeftTopY();
 		}
 		public virtual bool IsResizeX(int nIx)
 		{
@@ -924,8 +840,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("IsResizeX", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.IsResizeX(nIx);
-			return __retVal;
+			return ocx.IsResizeX(nIx);
 		}
 		public virtual bool IsResizeY(int nIy)
 		{
@@ -933,8 +848,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("IsResizeY", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.IsResizeY(nIy);
-			return __retVal;
+			return ocx.IsResizeY(nIy);
 		}
 		public virtual bool SetResizeX(int nIx, bool bResize_)
 		{
@@ -942,8 +856,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetResizeX", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetResizeX(nIx, bResize_);
-			return __retVal;
+			return ocx.SetResizeX(nIx, bResize_);
 		}
 		public virtual bool SetResizeY(int nIy, bool bResize_)
 		{
@@ -951,8 +864,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetResizeY", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetResizeY(nIy, bResize_);
-			return __retVal;
+			return ocx.SetResizeY(nIy, bResize_);
 		}
 		/// <summary>
 		/// The default string is handed to the control unchanged. This wrapper adds no fallback of
@@ -964,8 +876,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetText2", ActiveXInvokeKind.MethodInvoke);
 			}
-			string __retVal = ocx.GetText2(iy, ix, pDefaultStr);
-			return __retVal;
+			return ocx.GetText2(iy, ix, pDefaultStr);
 		}
 		/// <summary>
 		/// dDefaultValue goes to the control unchanged. This wrapper does no parsing or fallback.
@@ -976,8 +887,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetDouble", ActiveXInvokeKind.MethodInvoke);
 			}
-			double __retVal = (double) ocx.GetDouble(iy, ix, dDefaultValue);
-			return __retVal;
+			return ocx.GetDouble(iy, ix, dDefaultValue);
 		}
 		/// <summary>
 		/// nDefaultValue goes to the control unchanged. This wrapper does no parsing or fallback.
@@ -988,8 +898,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetInt", ActiveXInvokeKind.MethodInvoke);
 			}
-			int __retVal = ocx.GetInt(iy, ix, nDefaultValue);
-			return __retVal;
+			return ocx.GetInt(iy, ix, nDefaultValue);
 		}
 		public virtual bool SetCellHPos(int iy, int ix, GoSpreadLib.ECellPosX eCellPos)
 		{
@@ -997,8 +906,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetCellHPos", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetCellHPos(iy, ix, eCellPos);
-			return __retVal;
+			return ocx.SetCellHPos(iy, ix, eCellPos);
 		}
 		public virtual bool SetCellVPos(int iy, int ix, GoSpreadLib.ECellPosY eCellPos)
 		{
@@ -1006,8 +914,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetCellVPos", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetCellVPos(iy, ix, eCellPos);
-			return __retVal;
+			return ocx.SetCellVPos(iy, ix, eCellPos);
 		}
 		public virtual GoSpreadLib.ECellPosX GetCellHPos(int iy, int ix)
 		{
@@ -1015,8 +922,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetCellHPos", ActiveXInvokeKind.MethodInvoke);
 			}
-			GoSpreadLib.ECellPosX __retVal = ocx.GetCellHPos(iy, ix);
-			return __retVal;
+			return ocx.GetCellHPos(iy, ix);
 		}
 		public virtual GoSpreadLib.ECellPosY GetCellVPos(int iy, int ix)
 		{
@@ -1024,8 +930,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetCellVPos", ActiveXInvokeKind.MethodInvoke);
 			}
-			GoSpreadLib.ECellPosY __retVal = ocx.GetCellVPos(iy, ix);
-			return __retVal;
+			return ocx.GetCellVPos(iy, ix);
 		}
 		public virtual bool SetCommaMode(int iy, int ix, bool bCommaMode)
 		{
@@ -1033,8 +938,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetCommaMode", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetCommaMode(iy, ix, bCommaMode);
-			return __retVal;
+			return ocx.SetCommaMode(iy, ix, bCommaMode);
 		}
 		public virtual bool IsCommaMode(int iy, int ix)
 		{
@@ -1042,8 +946,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("IsCommaMode", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.IsCommaMode(iy, ix);
-			return __retVal;
+			return ocx.IsCommaMode(iy, ix);
 		}
 		public virtual bool SetCursorMoveMode(GoSpreadLib.ECursorMoveMode eCursorMode)
 		{
@@ -1051,8 +954,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetCursorMoveMode", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetCursorMoveMode(eCursorMode);
-			return __retVal;
+			return ocx.SetCursorMoveMode(eCursorMode);
 		}
 		public virtual GoSpreadLib.ECursorMoveMode GetCursorMoveMode()
 		{
@@ -1060,8 +962,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetCursorMoveMode", ActiveXInvokeKind.MethodInvoke);
 			}
-			GoSpreadLib.ECursorMoveMode __retVal = ocx.GetCursorMoveMode();
-			return __retVal;
+			return ocx.GetCursorMoveMode();
 		}
 		/// <summary>
 		/// Corners are given row first. UnconnectCell takes only the first corner.
@@ -1072,8 +973,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("ConnectCell", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.ConnectCell(iy1, ix1, iy2, ix2);
-			return __retVal;
+			return ocx.ConnectCell(iy1, ix1, iy2, ix2);
 		}
 		public virtual bool UnconnectCell(int iy1, int ix1)
 		{
@@ -1081,8 +981,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("UnconnectCell", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.UnconnectCell(iy1, ix1);
-			return __retVal;
+			return ocx.UnconnectCell(iy1, ix1);
 		}
 		public virtual bool SetInputFormat(int iy, int ix, string szInputFormat)
 		{
@@ -1090,8 +989,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetInputFormat", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetInputFormat(iy, ix, szInputFormat);
-			return __retVal;
+			return ocx.SetInputFormat(iy, ix, szInputFormat);
 		}
 		public virtual bool SetPrintFormat(int iy, int ix, string szPrintFormat)
 		{
@@ -1099,8 +997,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("SetPrintFormat", ActiveXInvokeKind.MethodInvoke);
 			}
-			bool __retVal = ocx.SetPrintFormat(iy, ix, szPrintFormat);
-			return __retVal;
+			return ocx.SetPrintFormat(iy, ix, szPrintFormat);
 		}
 		public virtual string GetInputFormat(int iy, int ix)
 		{
@@ -1108,8 +1005,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetInputFormat", ActiveXInvokeKind.MethodInvoke);
 			}
-			string __retVal = ocx.GetInputFormat(iy, ix);
-			return __retVal;
+			return ocx.GetInputFormat(iy, ix);
 		}
 		public virtual string GetPrintFormat(int iy, int ix)
 		{
@@ -1117,8 +1013,7 @@ namespace AxGoSpreadLib
 			{
 				throw new InvalidActiveXStateException("GetPrintFormat", ActiveXInvokeKind.MethodInvoke);
 			}
-			string __retVal = ocx.GetPrintFormat(iy, ix);
-			return __retVal;
+			return ocx.GetPrintFormat(iy, ix);
 		}
 
         /// <summary>
