@@ -2,7 +2,7 @@ Imports System.Linq
 Imports WellaTec
 
 ''' <summary>
-''' The fills the jobs use, run against the database the app's build makes from db/DP.sql.
+''' The fills the program uses, run against the database the app's build makes from db/DP.sql.
 ''' </summary>
 Public Class DatasetTests
 

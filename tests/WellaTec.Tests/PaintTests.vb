@@ -1,4 +1,4 @@
-''' <summary>Job 9: the paint catalogue and its pick into 塗装作業, and the bumper remark.</summary>
+''' <summary>The paint catalogue and its pick into 塗装作業, and the bumper remark.</summary>
 Public Class PaintTests
 
     <Fact>

@@ -1,4 +1,4 @@
-''' <summary>Jobs 4, 5 and 13: the settings grids, 更新 and 反映 into the vehicle grid, the titles.</summary>
+''' <summary>The settings grids, 更新 and 反映 into the vehicle grid, the titles.</summary>
 Public Class SettingsTests
 
     <Fact>

@@ -1,6 +1,6 @@
 Imports classCalculation
 
-''' <summary>Job 1: the trial gate and the licence dialog, and the amount rounding every job uses.</summary>
+''' <summary>The trial gate and the licence dialog, and the amount rounding every estimate uses.</summary>
 Public Class StartTests
 
     Private Shared Function SettingReg() As Integer

@@ -1,4 +1,4 @@
-''' <summary>Jobs 2, 3, 6 and 8: the buttons, the date, the 作業作成 grid's rules and its row menu.</summary>
+''' <summary>The buttons, the date, the 作業作成 grid's rules and its row menu.</summary>
 Public Class WorkTests
 
     <Fact>
