@@ -125,7 +125,7 @@ Partial Public Class dsDP1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class tblHKZDataTable
+    Partial Public Class tblHKZDataTable
         Inherits Global.System.Data.TypedTableBase(Of tblHKZRow)
         
         Private columnHikazeiID As Global.System.Data.DataColumn
