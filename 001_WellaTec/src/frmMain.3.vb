@@ -101,7 +101,7 @@ Partial Public Class frmMain
     Private Sub dgvP_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles dgvP.CellEndEdit
 
         Dim c As Integer = 0
-        c = CInt(Me.dgvP.CurrentCell.ColumnIndex)
+        c = Me.dgvP.CurrentCell.ColumnIndex
 
         Try
 
@@ -577,7 +577,6 @@ Partial Public Class frmMain
     Private Sub stKey(txt_sisu As TextBox, txtNm As TextBox, flg As Short)
         Dim p1 As String = Nothing
         Dim p2 As Long
-        Dim p3 As Long = 0
         Dim TRate As Integer = g_Denpyo.PRate
         Dim GKes As New classCalculation.GoukeiKeisan
         Dim t1Su As Long = 0
@@ -594,9 +593,9 @@ Partial Public Class frmMain
                             ' The labour amount comes from the index and g_Denpyo.PRate as read at
                             ' call time. It is shown with thousands separators, e.g. 125000 as
                             ' "125,000".
-                            p2 = GKes.koutin(CDbl(p1), CLng(TRate), 0, 0)
-                            ' For the amount boxes that have a TextChanged handler, this write
-                            ' also refreshes lblFSum.
+                            p2 = GKes.koutin(CDbl(p1), TRate, 0, 0)
+                            ' This write fires the amount box's TextChanged handler, which refreshes
+                            ' lblFSum (lblKsoSum for txtKksK, txtTipK and txt2KsK).
                             txtNm.Text = p2.ToString("#,###")
 
                         Catch ex As Exception

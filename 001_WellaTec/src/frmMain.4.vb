@@ -14,7 +14,7 @@ Partial Public Class frmMain
     '******************************************************************************
     '売上変更欄処理
 
-    'サイズロス("mm")
+    'ボディーシーリング 材料費
     Private Sub txtSlZ_Leave(sender As Object, e As EventArgs) Handles txtSlZ.Leave
         ' Anything CLng cannot convert becomes 0. A decimal rounds to the nearest whole number,
         ' with halves going to the even one, so "2.5" becomes 2. The "#,###" format writes 0 as an
@@ -31,15 +31,15 @@ Partial Public Class frmMain
 
     End Sub
 
-    '白版(単位:mm)
+    '防錆ワックス
     Private Sub numBw_ValueChanged(sender As Object, e As EventArgs) Handles numBw.ValueChanged
-        ' setEnbl runs first. The Z-count box is only usable while the width is above 0.
+        ' setEnbl runs first. The Z (material cost) box is only usable while the count is above 0.
         setEnbl(numBw, txtBwS, txtBwK)
 
         If numBw.Value > 0 Then
             txtBwZ.Enabled = True
         Else
-            ' Clearing the Z count fires txtBwZ_TextChanged, so lblZSUM drops this value right
+            ' Clearing the Z amount fires txtBwZ_TextChanged, so lblZSUM drops this value right
             ' away.
             txtBwZ.Text = Nothing
             txtBwZ.Enabled = False
@@ -80,7 +80,7 @@ Partial Public Class frmMain
         ' sumFs reads six amount boxes. A box that is empty or will not convert to Long counts as 0.
         lblFSum.Text = sumFs.ToString("#,###")
     End Sub
-    'Z数
+    '材料費
     Private Sub txtBwZ_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtBwZ.KeyPress
         If (e.KeyChar >= Chr(32) And e.KeyChar < Chr(45)) Or _
          (e.KeyChar > Chr(57)) Or _
@@ -101,7 +101,7 @@ Partial Public Class frmMain
         txtBwZ.Text = lo.ToString("#,###")
     End Sub
 
-    '剥版(単位:mm)
+    'ブース加算
     Private Sub chkBt_CheckedChanged(sender As Object, e As EventArgs) Handles chkBt.CheckedChanged
         Dim flg As Boolean = True
         Dim lo As Boolean = chkBt.Checked
@@ -165,7 +165,7 @@ Partial Public Class frmMain
         lblFSum.Text = sumFs.ToString("#,###")
     End Sub
 
-    '向け版(単位:Table)
+    '基礎加算
     Private Sub numKks_ValueChanged(sender As Object, e As EventArgs) Handles numKks.ValueChanged
         setEnbl(numKks, txtKksS, txtKksK)
     End Sub
@@ -194,7 +194,7 @@ Partial Public Class frmMain
         stKey(txtKksS, txtKksK, 2)
     End Sub
 
-    'ティッシュ(単位:Pound)
+    '低隠蔽加算
     Private Sub chkTipS_CheckedChanged(sender As Object, e As EventArgs) Handles chkTipS.CheckedChanged
         Dim flg As Boolean = True
         Dim lo As Boolean = chkTipS.Checked
@@ -236,7 +236,7 @@ Partial Public Class frmMain
     Private Sub txtTipK_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTipK.Leave
         stKey(txtTipS, txtTipK, 2)
     End Sub
-    'ゴールド帯“付き(単位:pound)
+    '２コートソリッド加算
     Private Sub chk2SS_CheckedChanged(sender As Object, e As EventArgs) Handles chk2SS.CheckedChanged
         Dim flg As Boolean = True
         Dim lo As Boolean = chk2SS.Checked
@@ -245,7 +245,7 @@ Partial Public Class frmMain
             Case False 'チェックなし
                 txt2SS.Enabled = False
                 txt2KsK.Enabled = False
-                ' Same as the tissue case: clearing these boxes refreshes lblKsoSum through
+                ' Same as the 低隠蔽 case: clearing these boxes refreshes lblKsoSum through
                 ' txt2KsK_TextChanged.
                 txt2SS.Text = Nothing
                 txt2KsK.Text = Nothing
@@ -442,7 +442,7 @@ Partial Public Class frmMain
     '全体計処理
     Private Sub lblZr1_TextChanged(sender As Object, e As EventArgs) Handles lblZr1.TextChanged
         Dim lozr As Long = 0
-        Dim losump As Long = 0
+        Dim lozsum As Long = 0
         Dim loAll As Long = 0
 
         ' A zero total shows as an empty label, and "" fails to convert. The Catch turns that back
@@ -453,12 +453,12 @@ Partial Public Class frmMain
             lozr = 0
         End Try
         Try
-            losump = lblZSUM.Text
+            lozsum = lblZSUM.Text
         Catch ex As Exception
-            losump = 0
+            lozsum = 0
         End Try
         ' Example: 1,200 from the grid plus 300 from the fields gives 1,500 in lblZrSum.
-        loAll = lozr + losump
+        loAll = lozr + lozsum
         lblZrSum.Text = loAll.ToString("#,###")
     End Sub
     ''' <summary>
@@ -466,7 +466,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub lblZSUM_TextChanged(sender As Object, e As EventArgs) Handles lblZSUM.TextChanged
         Dim lozr As Long = 0
-        Dim losump As Long = 0
+        Dim lozsum As Long = 0
         Dim loAll As Long = 0
 
 
@@ -476,11 +476,11 @@ Partial Public Class frmMain
             lozr = 0
         End Try
         Try
-            losump = lblZSUM.Text
+            lozsum = lblZSUM.Text
         Catch ex As Exception
-            losump = 0
+            lozsum = 0
         End Try
-        loAll = lozr + losump
+        loAll = lozr + lozsum
 
         lblZrSum.Text = loAll.ToString("#,###")
 
@@ -543,10 +543,10 @@ Partial Public Class frmMain
         Dim txt2 As String = Nothing
         Dim txt3 As String = Nothing
         Dim txt As String = Nothing
-        Dim lo As Integer = 0
+        Dim r As Integer = 0
 
         ' The remark goes into the row that is current when the button is clicked.
-        lo = dgvP.CurrentRow.Index
+        r = dgvP.CurrentRow.Index
 
         If rdoBmpL.Checked Then
             txt1 = "大型"
@@ -575,7 +575,7 @@ Partial Public Class frmMain
         Try
             ' Column 6 is not column 10, so this write does not re-total the grid. A failed write
             ' is ignored.
-            dgvP.Item(6, lo).Value = txt
+            dgvP.Item(6, r).Value = txt
         Catch ex As Exception
         End Try
     End Sub

@@ -97,7 +97,7 @@ Partial Public Class frmMain
 
             End Try
 
-            'ドアサッシュ
+            '2トーン色
             Try
                 _putData = Nothing
                 _putData = ComboBox2.Text

@@ -54,8 +54,8 @@ Partial Public Class frmMain
             agsHdai.GetText(sztmp, 1, T_RR)
 
             If sztmp = "" Then
-                ' txtRR should hold an integer. If it does not, the Catch reads it again through
-                ' toLng, which gives 0 for text that will not convert.
+                ' Text that will not convert makes CInt throw, and the Catch reads it again
+                ' through toLng, which gives 0.
                 g_Denpyo.RRate = CInt(txtRR.Text)
             Else
                 g_Denpyo.RRate = CInt(sztmp)
@@ -118,7 +118,7 @@ Partial Public Class frmMain
 
         ' sheet(5, 3)	KSSum	単価
         Try
-            ' The subtotal grid is read across row 1 by column. Column 4 is not read.
+            ' The subtotal grid is read down column 1 by row. Row 4 is not read.
             agsSubTotal.GetText(sztmp, 1, 1)
             g_Denpyo.KSSum = CLng(sztmp)
         Catch ex As Exception
@@ -222,7 +222,7 @@ Partial Public Class frmMain
 
         ' sheet(5, 34)	SZeiGaku	単価
         Try
-            ' Only this total is read from row 2. Every other total uses row 1.
+            ' Only this total is read from column 2. Every other total uses column 1.
             agsTotal.GetText(sztmp, 4, 2)
             g_Denpyo.SZeiGaku = CLng(sztmp)
         Catch ex As Exception
@@ -615,12 +615,9 @@ Partial Public Class frmMain
     End Sub
     Private Sub saveCSV(ByVal csvFName As String, ByVal dg As DataGridView)
 
-        Dim FName As String
-        FName = csvFName
-
         ' False overwrites any existing file. Characters that Shift_JIS cannot encode are written
         ' as "?" by the default encoder.
-        Using sw As New IO.StreamWriter(FName, False, System.Text.Encoding.GetEncoding("SHIFT_JIS"))
+        Using sw As New IO.StreamWriter(csvFName, False, System.Text.Encoding.GetEncoding("SHIFT_JIS"))
 
             Dim col As Integer
             Dim row As Integer

@@ -144,7 +144,6 @@ Partial Public Class frmMain
 
                     Dim dt As DataTable = ds.Tables(0)
                     Dim rCount As Integer = dt.Rows.Count
-                    Dim cCount As Integer = dt.Columns.Count
                     For i = 0 To rCount - 1
                         ' The text in column 0 is converted to Boolean. Text that cannot convert
                         ' throws, and the outer Catch shows the error message.
@@ -247,7 +246,7 @@ Partial Public Class frmMain
 
             End If
 
-            ' Any change in column 0 enables calculation and blocks the copy.
+            ' Any change in column 0 enables saving (更新) and blocks the copy (反映).
             Button9.Enabled = True '計算ボタン
             Button10.Enabled = False 'コピーボタン
 
@@ -722,7 +721,7 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Counts rows with a value in column 1 in both DGV2 and dgvPM against the limit in arP(10).
-    ''' Reaching the limit already warns: with a limit of 30, 18 + 12 = 30 rows shows the message.
+    ''' Reaching the limit already warns: arP(10) is 362, so 362 filled rows show the message.
     ''' It only warns and blocks nothing. s is appended to the message.
     ''' </summary>
     Private Sub calRow(s As String)
