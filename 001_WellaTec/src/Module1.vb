@@ -314,10 +314,10 @@ Module Module1
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this deletes nothing. It only clears ReadOnly on the folder tree, so that
-    ''' setFolder's delete of the CP folder does not fail on a read-only file.
+    ''' Clears ReadOnly on the folder tree, so that setFolder's delete of the CP folder does not
+    ''' fail on a read-only file.
     ''' </summary>
-    Public Sub DeleteDirectory(ByVal dir As String)
+    Public Sub ClearReadonly(ByVal dir As String)
         'ReadOnly属性を削除する
         RemoveReadonlyAttribute(New System.IO.DirectoryInfo(dir))
     End Sub
@@ -395,7 +395,7 @@ Module Module1
             If Not Directory.Exists(strFolderPath_CP) Then
                 Directory.CreateDirectory(strFolderPath_CP)
             Else
-                DeleteDirectory(strFolderPath_CP)
+                ClearReadonly(strFolderPath_CP)
                 Directory.Delete(strFolderPath_CP, True)
                 Directory.CreateDirectory(strFolderPath_CP)
             End If
@@ -424,7 +424,7 @@ Module Module1
             m_strMDB1 = ss
             m_strMDB2 = strFile_MDB
             'テンプファイル類取り崩し
-            DeleteDirectory(strFolderPath_PN)
+            ClearReadonly(strFolderPath_PN)
 
         Catch ex As Exception
             MsgBox("フォルダーエラー / " & ex.Message)

@@ -231,8 +231,8 @@ Partial Public Class frmMain
         Dim CellColumn As Integer
         Dim iSisuu As Double
         Dim kingao As Long
-        Dim kosu As Long
-        Dim tannka As Double
+        Dim tannka As Long
+        Dim kosu As Double
         Dim Keikei As Long
         Dim sum1 As Long
         Dim i As Integer
@@ -293,7 +293,7 @@ Partial Public Class frmMain
 
                         End Try
 
-                    ' Column 8 holds the quantity and column 9 the unit price. The product goes
+                    ' Column 8 holds the unit price and column 9 the quantity. The product goes
                     ' into column 10 and sums into subtotal cell (2,1).
                     Case 8, 9   '部品購入数量・単価のとき
 
@@ -301,14 +301,14 @@ Partial Public Class frmMain
 
                             If Me.DGV2.Item(8, CellRow).Value.ToString <> Nothing And Me.DGV2.Item(9, CellRow).Value.ToString <> Nothing Then
 
-                                kosu = 0
-                                tannka = 0.0
-                                kosu = Me.DGV2.Item(8, CellRow).Value
-                                tannka = Me.DGV2.Item(9, CellRow).Value
-                                ' kosu is a Long, so a fractional quantity is rounded before
+                                tannka = 0
+                                kosu = 0.0
+                                tannka = Me.DGV2.Item(8, CellRow).Value
+                                kosu = Me.DGV2.Item(9, CellRow).Value
+                                ' tannka is a Long, so a fractional unit price is rounded before
                                 ' multiplying. The product is rounded to a whole amount too, e.g.
-                                ' 3 × 1250.50 = 3751.5, stored as 3752.
-                                Keikei = kosu * tannka
+                                ' 1250 × 1.5 = 1875.
+                                Keikei = tannka * kosu
                                 Me.DGV2.Item(10, CellRow).Value = Keikei.ToString("n0")
                                 For i = 0 To Me.DGV2.RowCount - 1
                                     sum1 = sum1 + Me.DGV2.Item(10, i).Value
@@ -448,8 +448,8 @@ Partial Public Class frmMain
         Dim CellColumn As Integer
         Dim CellRow As Integer
         Dim iSisuu As Double    '単なる交換ならば　Long
-        Dim iKosuu As Long
-        Dim iTannka As Double
+        Dim iKingaku As Long
+        Dim iKosuu As Double
 
         ' Mono raises CellValueChanged again when the same value is written back (.NET does not),
         ' so the formatted value written below would call this handler without end.
@@ -483,16 +483,16 @@ Partial Public Class frmMain
                     ' so the two cannot disagree.
                     If Me.DGV2.Item(6, CellRow).Value Is Nothing = False Then Me.DGV2.Item(6, CellRow).Value = Nothing
                     If Me.DGV2.Item(7, CellRow).Value Is Nothing = False Then
-                        iKosuu = 0
-                        iKosuu = Me.DGV2.Item(7, CellRow).Value
-                        Me.DGV2.Item(7, CellRow).Value = iKosuu.ToString("n0")
+                        iKingaku = 0
+                        iKingaku = Me.DGV2.Item(7, CellRow).Value
+                        Me.DGV2.Item(7, CellRow).Value = iKingaku.ToString("n0")
                     End If
 
                 Case 8
                     If Me.DGV2.Item(8, CellRow).Value Is Nothing = False Then
-                        iKosuu = 0
-                        iKosuu = Me.DGV2.Item(8, CellRow).Value
-                        Me.DGV2.Item(8, CellRow).Value = iKosuu.ToString("n0")
+                        iKingaku = 0
+                        iKingaku = Me.DGV2.Item(8, CellRow).Value
+                        Me.DGV2.Item(8, CellRow).Value = iKingaku.ToString("n0")
                     Else
                         ' Emptying the quantity or unit price clears the parts amount in column
                         ' 10.
@@ -501,18 +501,18 @@ Partial Public Class frmMain
                 Case 9  '-----------------単価は「F2」でなく「n0」としたほうがよかったが、テキストボックスから変更後の数字が読み込めなかったので、
                     '           「F2」としておいて、キー押し中に制御している
                     If Me.DGV2.Item(9, CellRow).Value Is Nothing = False Then
-                        iTannka = 0
-                        iTannka = Me.DGV2.Item(9, CellRow).Value
-                        Me.DGV2.Item(9, CellRow).Value = iTannka.ToString("F2")
+                        iKosuu = 0
+                        iKosuu = Me.DGV2.Item(9, CellRow).Value
+                        Me.DGV2.Item(9, CellRow).Value = iKosuu.ToString("F2")
                     Else
                         Me.DGV2.Item(10, CellRow).Value = Nothing
                     End If
 
                 Case 10
                     If Me.DGV2.Item(10, CellRow).Value Is Nothing = False Then
-                        iKosuu = 0
-                        iKosuu = Me.DGV2.Item(10, CellRow).Value
-                        Me.DGV2.Item(10, CellRow).Value = iKosuu.ToString("n0")
+                        iKingaku = 0
+                        iKingaku = Me.DGV2.Item(10, CellRow).Value
+                        Me.DGV2.Item(10, CellRow).Value = iKingaku.ToString("n0")
                     End If
             End Select
         Catch ex As Exception
@@ -686,8 +686,8 @@ Partial Public Class frmMain
                     e.Handled = True
                 End If
             Case 7, 8
-                ' Columns 7 and 8 also block ".", so only whole amounts and quantities can be
-                ' typed.
+                ' Columns 7 and 8 also block ".", so only whole labour charges and unit prices
+                ' can be typed.
                 If ((e.KeyChar >= " "c And _
                     e.KeyChar < "-"c) Or e.KeyChar > "9"c _
                     Or e.KeyChar = "/"c Or e.KeyChar = "."c) Then
@@ -758,10 +758,10 @@ Partial Public Class frmMain
     Private Sub PKeisan(ByVal flg As Integer)
         Dim iSisuu As String = Nothing
         Dim ikingao As Long = 0
-        Dim kosu As Integer = 0
+        Dim kouchin As Integer = 0
         Dim i As Integer
         ' Points use PRate in place of the labour rate.
-        Dim Rrate As Integer = Module1.g_Denpyo.PRate
+        Dim Prate As Integer = Module1.g_Denpyo.PRate
         Dim objCalcu As New classCalculation.GoukeiKeisan
         Dim sump1 As Long = 0
         Dim zarp1 As Long = 0
@@ -789,29 +789,29 @@ Partial Public Class frmMain
                             Else
                                 iSisuu = Nothing
                                 iSisuu = Me.dgvP.Item(7, CellRow).Value.ToString()
-                                ' Column 8 is derived from the quantity in column 7 and PRate.
+                                ' Column 8 is derived from the index in column 7 and PRate.
                                 ' Column 7 is rewritten to two decimals.
-                                ikingao = objCalcu.koutin(iSisuu, Rrate, 0)
+                                ikingao = objCalcu.koutin(iSisuu, Prate, 0)
 
-                                Me.dgvP.Item(7, CellRow).Value = CType(iSisuu, Single).ToString("F2") '数量
+                                Me.dgvP.Item(7, CellRow).Value = CType(iSisuu, Single).ToString("F2") '指数
                                 ' The "#,###" format turns 0 into an empty string, so a zero
                                 ' amount shows as a blank cell.
                                 Me.dgvP.Item(8, CellRow).Value = ikingao.ToString("#,###") '金額
                             End If
                         Catch ex As Exception
                         End Try
-                        '「数量　*　単価」
+                        '「工賃　*　材料率」
                         Try
                             If Me.dgvP.Item(8, CellRow).Value.ToString <> Nothing And Me.dgvP.Item(9, CellRow).Value.ToString <> Nothing Then
                                 ikingao = 0
-                                kosu = 0
+                                kouchin = 0
                                 iSisuu = Nothing
-                                iSisuu = Me.dgvP.Item(9, CellRow).Value.ToString() '単価
-                                kosu = Me.dgvP.Item(8, CellRow).Value
-                                ' The same calculation multiplies unit price by quantity here,
-                                ' with kosu in place of the rate.
-                                ikingao = objCalcu.koutin(iSisuu, kosu, 0)
-                                Me.dgvP.Item(10, CellRow).Value = ikingao.ToString("#,###") 'price計
+                                iSisuu = Me.dgvP.Item(9, CellRow).Value.ToString() '材料率
+                                kouchin = Me.dgvP.Item(8, CellRow).Value
+                                ' The same calculation multiplies the material rate by the labour
+                                ' charge here, with kouchin in place of the rate.
+                                ikingao = objCalcu.koutin(iSisuu, kouchin, 0)
+                                Me.dgvP.Item(10, CellRow).Value = ikingao.ToString("#,###") '材料費
                             End If
                         Catch ex As Exception
                         End Try
@@ -821,12 +821,12 @@ Partial Public Class frmMain
                         Try
                             If Me.dgvP.Item(8, CellRow).Value.ToString <> Nothing And Me.dgvP.Item(9, CellRow).Value.ToString <> Nothing Then
                                 ikingao = 0
-                                kosu = 0
+                                kouchin = 0
                                 iSisuu = Nothing
-                                iSisuu = Me.dgvP.Item(9, CellRow).Value.ToString() '単価
-                                kosu = Me.dgvP.Item(8, CellRow).Value
-                                ikingao = objCalcu.koutin(iSisuu, kosu, 0)
-                                Me.dgvP.Item(10, CellRow).Value = ikingao.ToString("#,###") 'price計
+                                iSisuu = Me.dgvP.Item(9, CellRow).Value.ToString() '材料率
+                                kouchin = Me.dgvP.Item(8, CellRow).Value
+                                ikingao = objCalcu.koutin(iSisuu, kouchin, 0)
+                                Me.dgvP.Item(10, CellRow).Value = ikingao.ToString("#,###") '材料費
                             End If
                         Catch ex As Exception
                         End Try

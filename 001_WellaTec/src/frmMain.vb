@@ -7,26 +7,13 @@ Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
 #Region "変数"
-    ''' <summary>
-    ''' x1 and y1 both start at 0 with the form. As Integers they raise OverflowException past
-    ''' 2,147,483,647 unless overflow checks are turned off for the project.
-    ''' </summary>
     Dim x1 As Integer 'UP,DOWNキーカウント
     Dim y1 As Integer 'UP,DOWNキーカウント
-    ''' <summary>
-    ''' These three paths and dno start as Nothing, not an empty string. String concatenation treats
-    ''' Nothing as empty, but calling a member such as Length on them throws until they are
-    ''' assigned.
-    ''' </summary>
     Dim strFile_B1 As String
     Dim strFile_B2 As String
     Dim strFile_B3 As String
     Dim dno As String
 
-    ''' <summary>
-    ''' Both start at 0, which is also a valid first row and column index, so 0 alone cannot mean
-    ''' that no cell has been recorded.
-    ''' </summary>
     Dim dgvRw As Integer
     Dim dgvCl As Integer
     ''' <summary>
