@@ -1,4 +1,4 @@
-// Stands in for System.Data.OleDb with Jet's text driver, as frmMain.7.vb (openCSV, stMS) uses
+// Stands in for System.Data.OleDb with Jet's text driver, as frmMain.LoadAndCsv.vb (openCSV, stMS) uses
 // it to read CSV files. Mono's System.Data.OleDb is not implemented: every member throws
 // NotImplementedException, its finalizer too, which kills the process. These classes sit in the
 // namespace WellaTec, so the app's code binds to them before its Imports System.Data.OleDb and
